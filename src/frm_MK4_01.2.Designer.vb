@@ -1,0 +1,55 @@
+Partial Class frm_MK4_01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CMB_Util_mute_position As System.Windows.Forms.ComboBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents CMB_function_FS_list As System.Windows.Forms.ComboBox
+    Friend WithEvents CMB_function_wsitch_type As System.Windows.Forms.ComboBox
+    Friend WithEvents List_preset As System.Windows.Forms.ListBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents PreSet_24 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_16 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_08 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_23 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_15 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_07 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_22 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_14 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_06 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_21 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_05 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_28 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_20 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_04 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_27 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_26 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_19 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_18 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_25 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_03 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_17 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_02 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_09 As System.Windows.Forms.CheckBox
+    Friend WithEvents PreSet_01 As System.Windows.Forms.CheckBox
+    Friend WithEvents LA_ef_04 As System.Windows.Forms.Label
+    Friend WithEvents LA_ef_03 As System.Windows.Forms.Label
+    Friend WithEvents LA_ef_02 As System.Windows.Forms.Label
+    Friend WithEvents LA_ef_01 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents cmb_pc4_number As System.Windows.Forms.ComboBox
+    Friend WithEvents cmb_pc1_number As System.Windows.Forms.ComboBox
+    Friend WithEvents cmb_pc5_number As System.Windows.Forms.ComboBox
+End Class
