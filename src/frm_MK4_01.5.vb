@@ -33,6 +33,67 @@ Partial Public Class frm_MK4_01
 
     End Sub
     ''' <summary>
+    ''' The value of the nibble pair at positions I_pos and I_pos + 1 of record I_bank.
+    ''' </summary>
+    Function 값읽기(ByVal I_bank As Integer, ByVal I_pos As Integer) As Integer
+        Return GI_Bank_date(I_bank, I_pos) * 16 + GI_Bank_date(I_bank, I_pos + 1)
+    End Function
+
+    ''' <summary>
+    ''' Fills every tab from GI_Bank_date once a dump is laid out. Each combo shows the value its
+    ''' handler writes back, so showing a dump leaves it as it was.
+    ''' </summary>
+    Public Sub 기본화면setting()
+        Call Preset이름읽어오기()
+        Call song리스트읽어오기()
+
+        Cmb_midi_out.SelectedIndex = 값읽기(359, 10)
+        CMB_receive_channel.SelectedIndex = 값읽기(359, 12)
+        ' A list already on its first row raises no SelectedIndexChanged, so its handler is called.
+        cmb_PC_List.SelectedIndex = 0
+        Call cmb_PC_List_SelectedIndexChanged(cmb_PC_List, EventArgs.Empty)
+        CMB_CC_List.SelectedIndex = 0
+        Call CMB_CC_List_SelectedIndexChanged(CMB_CC_List, EventArgs.Empty)
+        CMB_XPDL_global_channel.SelectedIndex = 값읽기(360, 66)
+        CMB_XPDL_global_number.SelectedIndex = 값읽기(361, 66)
+        CMB_XPDL_global_max_v.SelectedIndex = 값읽기(362, 66)
+        CMB_XPDL_global_min_v.SelectedIndex = 값읽기(363, 66)
+        CMB_Util_operate_Mode.SelectedIndex = 값읽기(364, 10)
+        CMB_Util_popping.SelectedIndex = 값읽기(364, 12)
+        CMB_Util_mute_position.SelectedIndex = 값읽기(364, 14)
+        CMB_Util_IA_max_page.SelectedIndex = 값읽기(364, 16)
+        Call F스위치세팅하기(0)
+
+        List_preset.SelectedIndex = 0
+        list_songs.SelectedIndex = 0
+        list_Set_list.SelectedIndex = 0
+        Call list_Set_list_SelectedIndexChanged(list_Set_list, EventArgs.Empty)
+    End Sub
+
+    Private Sub cmb_PC_List_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_PC_List.SelectedIndexChanged
+        ' As in 해당악기설정하기, a value the combo does not hold skips only that assignment; the
+        ' designer selects the first slot before the combos below have their items.
+        On Error Resume Next
+        ' PC slot n's channel is record 359, positions 14+2n/15+2n.
+        cmb_PC_Number.SelectedIndex = 값읽기(359, 14 + cmb_PC_List.SelectedIndex * 2)
+    End Sub
+
+    Private Sub CMB_CC_List_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_CC_List.SelectedIndexChanged
+        On Error Resume Next
+        Dim I_PC_no As Integer = CMB_CC_List.SelectedIndex
+        CMB_CC_channel.SelectedIndex = 값읽기(360, 10 + I_PC_no * 2)
+        CMB_CC_Number.SelectedIndex = 값읽기(361, 10 + I_PC_no * 2)
+        CMB_control_on_v.SelectedIndex = 값읽기(362, 10 + I_PC_no * 2)
+        CMB_control_off_v.SelectedIndex = 값읽기(363, 10 + I_PC_no * 2)
+    End Sub
+
+    Private Sub CMB_function_FS_list_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_function_FS_list.SelectedIndexChanged
+        On Error Resume Next
+        ' Switch n's type is bit n+1 of record 364, positions 18/19: 1 Momentary, 0 Latched.
+        CMB_function_wsitch_type.SelectedIndex = PI_Bit(값읽기(364, 18), CMB_function_FS_list.SelectedIndex + 1)
+    End Sub
+
+    ''' <summary>
     ''' Fills both song lists from rows 251 to 349, so list index i is row 251+i. The set-list code
     ''' relies on list_songs and list_available_songs sharing that order.
     ''' </summary>

@@ -64,6 +64,15 @@ Partial Public Class frm_MK4_01
         End If
     End Sub
 
+    Private Sub Btn_Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Open.Click
+        OpenFileD.ShowDialog()
+    End Sub
+
+    Private Sub OpenFileD_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileD.FileOk
+        Call openfile자료읽기(OpenFileD.FileName)
+        If PB_파일읽기 Then Call 기본화면setting()
+    End Sub
+
     Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
     End Sub
 
