@@ -40,6 +40,10 @@ Partial Public Class frm_MK4_01
     Private PI_Copy_song_item_no As Integer = 0
     Private PS_Copy_song_item As String = ""
     Private PI_LIST_Bank_NO As Integer = 0
+    ''' <summary>
+    ''' True while a record's title is being shown, so the title boxes' handlers do not write it back.
+    ''' </summary>
+    Private PB_제목표시중 As Boolean = False
 #End Region
 
     Public Sub New()

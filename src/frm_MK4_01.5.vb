@@ -68,6 +68,16 @@ Partial Public Class frm_MK4_01
         list_songs.SelectedIndex = 0
         list_Set_list.SelectedIndex = 0
         Call list_Set_list_SelectedIndexChanged(list_Set_list, EventArgs.Empty)
+
+        ' The copy menus as their ItemClicked handlers rebuild them.
+        BankCopy.Items.Clear()
+        For I_idx_cont As Integer = 0 To 249
+            BankCopy.Items.Add("Copy To " & List_preset.Items.Item(I_idx_cont))
+        Next
+        SongCopy.Items.Clear()
+        For I_idx_cont As Integer = 1 To list_songs.Items.Count - 1
+            SongCopy.Items.Add("Copy To " & list_songs.Items.Item(I_idx_cont))
+        Next
     End Sub
 
     Private Sub cmb_PC_List_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_PC_List.SelectedIndexChanged

@@ -389,7 +389,7 @@ Partial Public Class frm_MK4_01
                     i1 = i1 + 1
                 Loop Until i1 > 15
                 List_preset.Items.Item(PI_Copy_Item_NO) = Trim(Str(PI_Copy_Item_NO)) & " : " & hab
-                list_available_preset.Items.Item(PI_Copy_Item_NO) = Trim(Str(PI_Copy_Item_NO)) & ": " & hab
+                list_available_preset.Items.Item(PI_Copy_Item_NO - 1) = Trim(Str(PI_Copy_Item_NO)) & ": " & hab
 
                 BankCopy.Items.Clear()
                 For I_idx_cont = 0 To 249
@@ -464,9 +464,51 @@ Partial Public Class frm_MK4_01
     End Sub
 
     Private Sub txt_preset_title_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_preset_title.TextChanged
+        lab입력갯수.Text = Len(txt_preset_title.Text) & "/16"
+        If PB_제목표시중 Then Exit Sub
+        GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 250
+        Call 제목쓰기(GI_현재선택_Preset_No, txt_preset_title.Text)
     End Sub
 
     Private Sub txt_song_title_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_song_title.TextChanged
+        S입력갯수.Text = Len(txt_song_title.Text) & "/16"
+        If PB_제목표시중 Then Exit Sub
+        GI_현재선택_Preset_No = list_songs.SelectedIndex + 251
+        Call 제목쓰기(GI_현재선택_Preset_No, txt_song_title.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Writes a title of at most 16 characters into positions 42 to 73 of a record as nibble pairs.
+    ''' The characters past the title are code 0, which the name readers drop.
+    ''' </summary>
+    Sub 제목쓰기(ByVal I_bank As Integer, ByVal S_title As String)
+        Dim I_code As Integer
+        For I_idx_cont = 0 To 15
+            I_code = 0
+            If I_idx_cont < Len(S_title) Then I_code = Asc(Mid(S_title, I_idx_cont + 1, 1))
+            GI_Bank_date(I_bank, 42 + I_idx_cont * 2) = I_code \ 16
+            GI_Bank_date(I_bank, 43 + I_idx_cont * 2) = I_code Mod 16
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Asks the name of effect LA_ef_01 to LA_ef_28 and shows it as that label's tooltip. An empty
+    ''' answer keeps the old name.
+    ''' </summary>
+    Private Sub LA_ef_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LA_ef_01.Click, LA_ef_02.Click, _
+                    LA_ef_03.Click, LA_ef_04.Click, LA_ef_05.Click, LA_ef_06.Click, LA_ef_07.Click, LA_ef_08.Click, LA_ef_09.Click, _
+                    LA_ef_10.Click, LA_ef_11.Click, LA_ef_12.Click, LA_ef_13.Click, LA_ef_14.Click, LA_ef_15.Click, LA_ef_16.Click, _
+                    LA_ef_17.Click, LA_ef_18.Click, LA_ef_19.Click, LA_ef_20.Click, LA_ef_21.Click, LA_ef_22.Click, LA_ef_23.Click, _
+                    LA_ef_24.Click, LA_ef_25.Click, LA_ef_26.Click, LA_ef_27.Click, LA_ef_28.Click
+        Dim I_idx As Integer = Array.IndexOf(LAB_Effectname, sender)
+        Dim S_name As String = InputBox(LAB_Effectname(I_idx).Text & " : Effect name", "Effect_name", PS_Effect_name(I_idx))
+        If S_name <> "" Then PS_Effect_name(I_idx) = S_name
+        Effect_tooltip.SetToolTip(LAB_Effectname(I_idx), PS_Effect_name(I_idx))
+    End Sub
+
+    Private Sub lab설정_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lab설정.Click
+        P_Device_select.Visible = True
     End Sub
 
     Private Sub btn_device_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_device.Click
@@ -474,6 +516,7 @@ Partial Public Class frm_MK4_01
     End Sub
 
     Private Sub List_preset_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_preset.SelectedIndexChanged
+        Call 현재_preset_표시하기()
     End Sub
 
 
@@ -489,11 +532,15 @@ Partial Public Class frm_MK4_01
         Else
             lab_select_preset_name.Text = "Preset NO : " & 해당악기
         End If
+        ' Showing a record empties the title box and fills it; the name stays as it was.
+        PB_제목표시중 = True
         txt_preset_title.Text = ""
         Call 해당악기설정하기(해당악기)
+        PB_제목표시중 = False
     End Sub
 
     Private Sub list_songs_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles list_songs.SelectedIndexChanged
+        Call 현재_song표시하기()
     End Sub
 
     Sub 현재_song표시하기()
@@ -528,6 +575,7 @@ Partial Public Class frm_MK4_01
             PI_선택된Available_Preset_선택번호 = B1 * 16 + B2
             List_Preset_in_song.Items.Add(list_available_preset.Items.Item(PI_선택된Available_Preset_선택번호))
         Next
+        PB_제목표시중 = True
         txt_song_title.Text = ""
         S_Bank_name = ""
         S_hap = ""
@@ -544,6 +592,7 @@ Partial Public Class frm_MK4_01
             End If
         Next
         txt_song_title.Text += RTrim(S_Bank_name)
+        PB_제목표시중 = False
     End Sub
 
     ''' <summary>
