@@ -96,6 +96,9 @@ Partial Public Class frm_MK4_01
         FileOpen(1, S_filename, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
         I_idx_cont = 0
         Do
+            ' FileGet past the end throws, so a shorter file ends the reading and the header
+            ' check below decides.
+            If EOF(1) Then Exit Do
             FileGet(1, V_byte)
             GI_Bank_date(PI_bank, PI_Mem_count) = V_byte
             BY_buff(I_idx_cont) = V_byte
