@@ -89,13 +89,34 @@ Module Editor
 
     ''' <summary>A mouse click on a control: its OnClick, which also ticks a CheckBox.</summary>
     Public Sub Click(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
+        Raise(control, "OnClick", EventArgs.Empty)
     End Sub
 
     Public Sub DoubleClick(ByVal control As Control)
-        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        Raise(control, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+    End Sub
+
+    ''' <summary>A right click on a list, then a click on an item of the copy menu it opens.</summary>
+    Public Sub CopyTo(ByVal list As Control, ByVal menu As ContextMenuStrip, ByVal index As Integer)
+        Raise(list, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+        Raise(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items(index)))
+    End Sub
+
+    Private Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {e})
     End Sub
 End Module
+
+''' <summary>A test class with an editor of its own for each test.</summary>
+Public MustInherit Class EditorTest
+    Implements IDisposable
+
+    Protected form As frm_MK4_01 = Start()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+End Class
 
 ''' <summary>
 ''' Answers the modal boxes that open while it lives, in turn: "Button" clicks that button, and

@@ -4,13 +4,7 @@ Imports System.IO
 ''' Start, Receive, Stop, Send, Open, Save As, the Global Setting tab, Device Select and Close.
 ''' </summary>
 Public Class StartAndDeviceTests
-    Implements IDisposable
-
-    Private form As frm_MK4_01 = Start()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits EditorTest
 
     ''' <summary>A dump that sets something on every tab.</summary>
     Private Shared Function SampleDump() As Byte()
