@@ -673,7 +673,10 @@ Partial Public Class frm_MK4_01
         ' received size.
         Application.DoEvents()
 
+        ' Emptying the title box is not a typed title, so the shown record keeps its name.
+        PB_제목표시중 = True
         txt_preset_title.Text = ""
+        PB_제목표시중 = False
         Tim진행.Start()
 
         MidiReadExStart()

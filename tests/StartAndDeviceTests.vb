@@ -54,13 +54,17 @@ Public Class StartAndDeviceTests
     End Sub
 
     <Fact>
-    Public Sub Receive_RefusesADumpWithAnotherHeader()
-        Dim dump() As Byte = SampleDump()
-        dump(2) = &H22
-        File.WriteAllBytes(UnitMemory, dump)
+    Public Sub Receive_RefusesADumpWithAnotherHeader_AndKeepsWhatIsShown()
+        Dim unit() As Byte = SampleDump()
+        unit(2) = &H22
+        File.WriteAllBytes(UnitMemory, unit)
+        Dim shown() As Byte = BlankDump()
+        SetName(shown, 250, "Keep")
+        OpenFile(form, shown)
+
         Receive()
-        Assert.False(form.Btn_send.Enabled Or form.tab_메인.Enabled)
-        Assert.Equal(0, form.List_preset.Items.Count)
+        Assert.False(form.pro진행율.Visible)
+        Assert.Equal(shown, SaveAs(form))
     End Sub
 
     <Fact>
