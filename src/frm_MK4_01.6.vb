@@ -83,12 +83,11 @@ Partial Public Class frm_MK4_01
 
     End Sub
     ''' <summary>
-    ''' Reads exactly 27010 bytes into GI_Bank_date, record by record. The file is then accepted
-    ''' only if its first seven bytes match the expected header.
+    ''' Reads exactly 27010 bytes into BY_buff. The file is then accepted only if its first seven
+    ''' bytes match the expected header, and only then laid into GI_Bank_date, record by record.
     ''' </summary>
     Sub openfile자료읽기(ByVal S_filename As String)
         Dim V_byte As Byte
-        Dim BY_buff() As Byte
         Dim I_idx_cont As Integer = 0
         ReDim BY_buff(27010)
         PI_bank = 0 ' 전역변수 1 의 현재 BANK NO = 0
@@ -100,16 +99,7 @@ Partial Public Class frm_MK4_01
             ' check below decides.
             If EOF(1) Then Exit Do
             FileGet(1, V_byte)
-            GI_Bank_date(PI_bank, PI_Mem_count) = V_byte
             BY_buff(I_idx_cont) = V_byte
-            PI_Mem_count = PI_Mem_count + 1
-            If PI_Mem_count > 74 Then
-                lab_08.Text = Hex(GI_Bank_date(PI_bank, 8))
-                lab_09.Text = Hex(GI_Bank_date(PI_bank, 9))
-                Bank값.Text = PI_bank
-                PI_bank = PI_bank + 1
-                PI_Mem_count = 1
-            End If
             I_idx_cont = I_idx_cont + 1
             ' Reading stops after index 27009 whatever the file length, so trailing bytes are
             ' ignored.
@@ -124,6 +114,7 @@ Partial Public Class frm_MK4_01
              BY_buff(3) = &H6 And BY_buff(4) = &H0 And BY_buff(5) = &H4 And _
              BY_buff(6) = &H7E Then
 
+            Call 읽은Byte를배치하기()
             Btn_send.Enabled = True
             tab_메인.Enabled = True
             btn_save_as.Enabled = True

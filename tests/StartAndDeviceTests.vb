@@ -111,6 +111,12 @@ Public Class StartAndDeviceTests
         Assert.Contains("읽을 수 있는 파일이 아닙니다", OpenFile(form, notADump, "OK"))
         Assert.Contains("읽을 수 있는 파일이 아닙니다", OpenFile(form, Text.Encoding.ASCII.GetBytes("a short text"), "OK"))
         Assert.False(form.Btn_send.Enabled Or form.tab_메인.Enabled)
+
+        ' A refused file leaves the dump that is shown as it was.
+        Dim good() As Byte = SampleDump()
+        OpenFile(form, good)
+        OpenFile(form, notADump, "OK")
+        Assert.Equal(good, SaveAs(form))
     End Sub
 
     <Fact>
