@@ -90,8 +90,6 @@ Partial Public Class frm_MK4_01
         Dim V_byte As Byte
         Dim I_idx_cont As Integer = 0
         ReDim BY_buff(27010)
-        PI_bank = 0 ' 전역변수 1 의 현재 BANK NO = 0
-        PI_Mem_count = 1
         FileOpen(1, S_filename, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
         I_idx_cont = 0
         Do
