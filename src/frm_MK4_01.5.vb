@@ -71,7 +71,7 @@ Partial Public Class frm_MK4_01
 
         ' The copy menus as their ItemClicked handlers rebuild them.
         BankCopy.Items.Clear()
-        For I_idx_cont As Integer = 0 To 249
+        For I_idx_cont As Integer = 0 To 250
             BankCopy.Items.Add("Copy To " & List_preset.Items.Item(I_idx_cont))
         Next
         SongCopy.Items.Clear()
@@ -131,8 +131,8 @@ Partial Public Class frm_MK4_01
                 ' Str(100 + row - 250) gives " 101" for row 251. After Trim, Mid(..., 2, 2) yields
                 ' the two-digit number "01", and row 349 yields "99". An empty or all-blank name
                 ' gets a default label instead.
-                list_songs.Items.Add(Mid(Trim(Str(100 + D_loop_1 - 250)), 2, 2) & " : " & "Song " & Mid(Trim(Str(100 + D_loop_1 - 250)), 2, 1))
-                list_available_songs.Items.Add(Mid(Trim(Str(100 + D_loop_1 - 250)), 2, 2) & " : " & "Song " & Mid(Trim(Str(100 + D_loop_1 - 250)), 2, 1))
+                list_songs.Items.Add(Mid(Trim(Str(100 + D_loop_1 - 250)), 2, 2) & " : " & "Song " & Mid(Trim(Str(100 + D_loop_1 - 250)), 2, 2))
+                list_available_songs.Items.Add(Mid(Trim(Str(100 + D_loop_1 - 250)), 2, 2) & " : " & "Song " & Mid(Trim(Str(100 + D_loop_1 - 250)), 2, 2))
 
             Else
                 list_songs.Items.Add(Mid(Trim(Str(100 + D_loop_1 - 250)), 2, 2) & " : " & S_temp)
@@ -156,7 +156,8 @@ Partial Public Class frm_MK4_01
         For D_loop_2 = 0 To 4
 
             D_temp_1 = GI_Bank_date(D_loop_1, 10 + D_loop_2 * 2)
-            D_temp_2 = GI_Bank_date(D_loop_1, 10 + D_loop_2 * 2)
+            D_temp_2 = GI_Bank_date(D_loop_1, 11 + D_loop_2 * 2)
+            PI_선택된Available_Preset_선택번호 = D_temp_1 * 16 + D_temp_2
             List_Preset_in_song.Items.Add(list_available_preset.Items(PI_선택된Available_Preset_선택번호))
 
         Next
@@ -584,10 +585,10 @@ Partial Public Class frm_MK4_01
         '   2. preset in the song에서 이미 선택되어 있는 Preset No 찾기
         '       After (song + sone Preset No)
         '---------------------------------------------------------------
-        D_temp_1 = GI_Bank_date(GI_현재선택_Preset_No, 10 + (PI_선택된_Preset_in_the_Song_선택번호 - 1) * 2)
-        D_temp_2 = GI_Bank_date(GI_현재선택_Preset_No, 11 + (PI_선택된_Preset_in_the_Song_선택번호 - 1) * 2)
+        D_temp_1 = GI_Bank_date(GI_현재선택_Preset_No, 10 + PI_선택된_Preset_in_the_Song_선택번호 * 2)
+        D_temp_2 = GI_Bank_date(GI_현재선택_Preset_No, 11 + PI_선택된_Preset_in_the_Song_선택번호 * 2)
 
-        PI_선택된Available_Preset_선택번호 = D_temp_1 * 16 + D_temp_2 + 1
+        PI_선택된Available_Preset_선택번호 = D_temp_1 * 16 + D_temp_2
     End Sub
 
     Private Sub list_songs_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles list_songs.MouseUp

@@ -349,7 +349,7 @@ Partial Public Class frm_MK4_01
     Private Sub BankCopy_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles BankCopy.ItemClicked
         On Error Resume Next
         PS_Copy_item = e.ClickedItem.ToString
-        ' The menu is rebuilt below from List_preset rows 0–249, so menu index n is list row n and
+        ' The menu is rebuilt below from List_preset rows 0–250, so menu index n is list row n and
         ' record n − 1. Index 0 is the global row and is never used as a copy target.
         PI_Copy_Item_NO = e.ClickedItem.Owner.Items.IndexOf(e.ClickedItem)
         BankCopy.Hide()
@@ -360,10 +360,13 @@ Partial Public Class frm_MK4_01
             If PI_Copy_Item_NO > 0 Then ' Bank 값일때
 
                 Dim I_idx_cont As Integer
+                ' The source is record n − 1 of list row n, and the global row 0 is record 250.
+                Dim I_source As Integer = PI_LIST_Bank_NO - 1
+                If I_source < 0 Then I_source = 250
                 ' Only positions 10–73 are copied: the switch groups, program changes, pedal
                 ' settings and name. Positions 1–9 of the target stay as they were.
                 For I_idx_cont = 10 To 73
-                    GI_Bank_date(PI_Copy_Item_NO - 1, I_idx_cont) = GI_Bank_date(PI_LIST_Bank_NO - 1, I_idx_cont)
+                    GI_Bank_date(PI_Copy_Item_NO - 1, I_idx_cont) = GI_Bank_date(I_source, I_idx_cont)
                 Next
                 Dim i1, b1, b2 As Integer
                 Dim hab As String = ""
@@ -384,7 +387,7 @@ Partial Public Class frm_MK4_01
                 list_available_preset.Items.Item(PI_Copy_Item_NO - 1) = Trim(Str(PI_Copy_Item_NO)) & ": " & hab
 
                 BankCopy.Items.Clear()
-                For I_idx_cont = 0 To 249
+                For I_idx_cont = 0 To 250
                     BankCopy.Items.Add("Copy To " & List_preset.Items.Item(I_idx_cont))
                 Next
             End If

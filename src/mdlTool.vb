@@ -334,8 +334,8 @@ Module mdlTool
         Dim rd As IO.StreamReader
         Dim sFinalRet As String
 
-        '주소 앞에 http:// 가 없으면 붙여준다
-        If sWebUrl.IndexOf("http://", StringComparison.InvariantCultureIgnoreCase) < 0 Then
+        '주소 앞에 http:// 나 https:// 가 없으면 http:// 를 붙여준다
+        If sWebUrl.IndexOf("http://", StringComparison.InvariantCultureIgnoreCase) < 0 And sWebUrl.IndexOf("https://", StringComparison.InvariantCultureIgnoreCase) < 0 Then
             sWebUrl = "http://" & sWebUrl
         End If
 
@@ -402,6 +402,8 @@ Module mdlTool
             Catch ex As Exception
                 Continue For
             End Try
+            ' HttpGetResult answers a failed request with an empty string.
+            If sData = "" Then Continue For
             Exit For
         Next
 
@@ -492,12 +494,15 @@ Module mdlTool
             ExcelClose()
         End If
 
+        psExcelApp = Nothing
         Try
             psExcelApp = New Excel.ApplicationClass
             psExcelWorkbook = psExcelApp.Workbooks.Open(sExcelFilePath)
             psExcelWorksheet = psExcelWorkbook.Sheets.Item(1)
 
         Catch ex As Exception
+            ' An Excel that started is quit, so no instance is left running.
+            If psExcelApp IsNot Nothing Then psExcelApp.Quit()
             MessageBox.Show(ex.Message)
             Return False
         End Try
@@ -526,7 +531,8 @@ Module mdlTool
             Return ""
         End If
         Try
-            Return psExcelWorksheet.Cells(iRow, iCol).Value.ToString()
+            ' An empty cell's Value is Nothing, which reads as an empty string.
+            Return If(psExcelWorksheet.Cells(iRow, iCol).Value, "").ToString()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return ""
@@ -833,7 +839,7 @@ Module mdlTool
             nTotalSize = 0
 
             '파일 실어내기
-            file = New System.IO.FileStream(sFileName, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Write)
+            file = New System.IO.FileStream(sFileName, System.IO.FileMode.Create, System.IO.FileAccess.Write)
 
             Do While len > 0
                 nReadLen = respStream.Read(data, nTotalSize, len)
@@ -866,18 +872,19 @@ Module mdlTool
     End Function
 
     Public Function HttpDownloadFile(ByVal sURL As String, ByVal sFileName As String) As Boolean
+        Dim respStream As System.IO.Stream = Nothing
+        Dim file As System.IO.FileStream = Nothing
         Try
             Dim req As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(sURL)
             req.UserAgent = ".NET Framework Client"
             req.Proxy = Nothing
             Dim res As System.Net.HttpWebResponse = req.GetResponse()
-            Dim respStream As System.IO.Stream = res.GetResponseStream()
+            respStream = res.GetResponseStream()
 
 
             Dim data(100000) As Byte
             Dim nTotalSize As Integer
             Dim nReadLen As Integer
-            Dim file As System.IO.FileStream
 
             Dim len As Integer
             len = data.Length
@@ -900,6 +907,9 @@ Module mdlTool
             file.Close()
 
         Catch ex As Exception
+            ' The half-written file is let go, so the second try below can write it.
+            If file IsNot Nothing Then file.Close()
+            If respStream IsNot Nothing Then respStream.Close()
             Dim sError As String = ex.Message
             If sError.IndexOf("원격") >= 0 Or sError.ToLower.IndexOf("remote") >= 0 Then
                 MessageBox.Show("인터넷 연결이 되지 않아 서버를 찾을 수 없습니다")
@@ -972,6 +982,8 @@ Module mdlTool
             ' 그다음, 새로 다운로드
             Dim sFileName As String = sLocalExeFilePath
             If HttpDownloadFile(sUpgradeExeFileHttpPath, sFileName) = False Then
+                ' A download that broke off leaves part of a file where the old EXE goes back.
+                System.IO.File.Delete(sExeMe)
                 System.IO.File.Move(sExeMeBak, sExeMe)
                 MessageBox.Show("업그레이드 파일을 다운 받을 수 없습니다.")
                 Return False
@@ -1139,11 +1151,9 @@ Module mdlTool
                 sNextBuf = sBuf.Substring(n + 1).Trim
                 sBuf = sNextBuf
             Else
-                If i = 1 Then
-                    sRetBuf = sBuf.Trim
-                Else
-                    sRetBuf = ""
-                End If
+                ' With no separator left, what remains is the last field.
+                sRetBuf = sBuf.Trim
+                sBuf = ""
             End If
 
             If i = iWhich Then
@@ -1234,18 +1244,10 @@ Module mdlTool
 
         If sngImage < sngDevice Then
             picDevice.Height = iMaxY
-            If sngImage < 1 Then
-                picDevice.Width = (iMaxY * sngImage)
-            Else
-                picDevice.Width = (iMaxY / sngImage)
-            End If
+            picDevice.Width = (iMaxY * sngImage)
         Else
             picDevice.Width = iMaxX
-            If sngImage < 1 Then
-                picDevice.Height = (iMaxX * sngImage)
-            Else
-                picDevice.Height = (iMaxX / sngImage)
-            End If
+            picDevice.Height = (iMaxX / sngImage)
         End If
 
     End Sub

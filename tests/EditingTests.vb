@@ -41,6 +41,8 @@ Public Class EditingTests
         Assert.Equal("5: Five", form.List_Preset_in_song.Items(0))
         Assert.Equal("1: ", form.List_Preset_in_song.Items(2))
         Assert.Equal("Verse", form.txt_song_title.Text)
+        form.Song리스트표시하기(1)
+        Assert.Equal({"5: Five", "1: "}, {form.List_Preset_in_song.Items(0), form.List_Preset_in_song.Items(2)})
 
         form.List_Preset_in_song.SelectedIndex = 2
         form.list_available_preset.SelectedIndex = 4
@@ -103,6 +105,7 @@ Public Class EditingTests
         Dim dump() As Byte = BlankDump()
         SetValue(dump, 2, 12, &H31)
         SetName(dump, 2, "Lead")
+        SetName(dump, 250, "Global")
         OpenFile(form, dump)
         form.List_preset.SelectedIndex = 3
 
@@ -115,6 +118,13 @@ Public Class EditingTests
         Assert.Equal("5 : Lead", form.List_preset.Items(5))
         Assert.Equal("5: Lead", form.list_available_preset.Items(4))
         Assert.Equal("6: ", form.list_available_preset.Items(5))
+
+        ' The global row 0 is record 250.
+        form.List_preset.SelectedIndex = 0
+        Using New ModalAnswers("Yes")
+            CopyTo(form.List_preset, form.BankCopy, 7)
+        End Using
+        Assert.Equal("7 : Global", form.List_preset.Items(7))
     End Sub
 
     <Fact>
