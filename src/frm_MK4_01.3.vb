@@ -1,4 +1,0 @@
-Partial Public Class frm_MK4_01
-    Inherits System.Windows.Forms.Form
-
-End Class
