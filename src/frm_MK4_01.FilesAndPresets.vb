@@ -201,7 +201,7 @@ Partial Public Class frm_MK4_01
         Call mdlMidi.MidiDeviceNameSet(Me.cmb_inputdevice.Text, Cmb_midi_out.Text)
     End Sub
 
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_midi_포트설정.Click
+    Private Sub btn_midi_포트설정_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_midi_포트설정.Click
         P_Device_select.Visible = False
         Call mdlMidi.MidiDeviceNameSet(Me.cmb_inputdevice.Text, cmb_outputdevice.Text)
         ' Item 0 is overwritten with the chosen name, so the first entry shows the current device.

@@ -90,11 +90,11 @@ Partial Public Class frm_MK4_01
 
     Private Sub CMB_CC_List_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_CC_List.SelectedIndexChanged
         On Error Resume Next
-        Dim I_PC_no As Integer = CMB_CC_List.SelectedIndex
-        CMB_CC_channel.SelectedIndex = 값읽기(360, 10 + I_PC_no * 2)
-        CMB_CC_Number.SelectedIndex = 값읽기(361, 10 + I_PC_no * 2)
-        CMB_control_on_v.SelectedIndex = 값읽기(362, 10 + I_PC_no * 2)
-        CMB_control_off_v.SelectedIndex = 값읽기(363, 10 + I_PC_no * 2)
+        Dim I_CC_no As Integer = CMB_CC_List.SelectedIndex
+        CMB_CC_channel.SelectedIndex = 값읽기(360, 10 + I_CC_no * 2)
+        CMB_CC_Number.SelectedIndex = 값읽기(361, 10 + I_CC_no * 2)
+        CMB_control_on_v.SelectedIndex = 값읽기(362, 10 + I_CC_no * 2)
+        CMB_control_off_v.SelectedIndex = 값읽기(363, 10 + I_CC_no * 2)
     End Sub
 
     Private Sub CMB_function_FS_list_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_function_FS_list.SelectedIndexChanged
@@ -144,13 +144,13 @@ Partial Public Class frm_MK4_01
         Next
     End Sub
 
-    Public Sub Song리스트표시하기(ByVal I_Song_pgae As Integer)
+    Public Sub Song리스트표시하기(ByVal I_Song_page As Integer)
         Dim D_temp_1 As Integer = 0
         Dim D_temp_2 As Integer = 0
         Dim D_loop_1 As Integer = 0
 
         ' Song rows start at 251, so page 0 reads the first song.
-        D_loop_1 = 251 + I_Song_pgae
+        D_loop_1 = 251 + I_Song_page
         List_Preset_in_song.Items.Clear()
 
         For D_loop_2 = 0 To 4
@@ -213,54 +213,54 @@ Partial Public Class frm_MK4_01
     End Sub
 
     Private Sub CMB_CC_channel_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_CC_channel.SelectedIndexChanged
-        Dim I_C_Num, I_PC_no As Integer
+        Dim I_C_Num, I_CC_no As Integer
         GI_현재선택_Preset_No = 360
-        I_PC_no = CMB_CC_List.SelectedIndex
+        I_CC_no = CMB_CC_List.SelectedIndex
 
         I_C_Num = CMB_CC_channel.SelectedIndex
         ' Rows 360 to 363 each hold one parameter (channel, number, on value, off value), and CC
         ' list slot n uses columns 10+2n and 11+2n. Slot 28 would reach columns 66 and 67, which
         ' hold the XPDL global values.
-        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_PC_no * 2) = 0
-        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_PC_no * 2) = I_C_Num
+        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = 0
+        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_C_Num
     End Sub
 
     Private Sub CMB_CC_Number_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_CC_Number.SelectedIndexChanged
-        Dim I_Cnt_No, I_A_nu, I_B_nu, I_PC_no As Integer
+        Dim I_Cnt_No, I_A_nu, I_B_nu, I_CC_no As Integer
         GI_현재선택_Preset_No = 361
-        I_PC_no = CMB_CC_List.SelectedIndex
+        I_CC_no = CMB_CC_List.SelectedIndex
 
         I_Cnt_No = CMB_CC_Number.SelectedIndex
         ' Every byte is kept as two nibble columns, the high nibble in the even column and the low
         ' one in the odd column. For example, 100 is stored as 6 and 4, since 6*16+4 = 100.
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_PC_no * 2) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_PC_no * 2) = I_B_nu
+        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = I_A_nu
+        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_B_nu
     End Sub
 
     Private Sub CMB_control_on_v_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_control_on_v.SelectedIndexChanged
-        Dim I_Cnt_No, I_A_nu, I_B_nu, I_PC_no As Integer
+        Dim I_Cnt_No, I_A_nu, I_B_nu, I_CC_no As Integer
         GI_현재선택_Preset_No = 362
-        I_PC_no = CMB_CC_List.SelectedIndex
+        I_CC_no = CMB_CC_List.SelectedIndex
 
         I_Cnt_No = CMB_control_on_v.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_PC_no * 2) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_PC_no * 2) = I_B_nu
+        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = I_A_nu
+        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_B_nu
     End Sub
 
     Private Sub CMB_control_off_v_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_control_off_v.SelectedIndexChanged
-        Dim I_Cnt_No, I_A_nu, I_B_nu, I_PC_no As Integer
+        Dim I_Cnt_No, I_A_nu, I_B_nu, I_CC_no As Integer
         GI_현재선택_Preset_No = 363
-        I_PC_no = CMB_CC_List.SelectedIndex
+        I_CC_no = CMB_CC_List.SelectedIndex
 
         I_Cnt_No = CMB_control_off_v.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_PC_no * 2) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_PC_no * 2) = I_B_nu
+        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = I_A_nu
+        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_B_nu
     End Sub
 
     Private Sub CMB_XPDL_global_channel_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_XPDL_global_channel.SelectedIndexChanged
@@ -368,7 +368,7 @@ Partial Public Class frm_MK4_01
         I_A_nu = GI_Bank_date(GI_현재선택_Preset_No, 18)
         I_B_nu = GI_Bank_date(GI_현재선택_Preset_No, 19)
 
-        Dim I_String As Integer
+        Dim I_mask As Integer
         ' Bits 1 to 4 of the packed value are the type flags of the four switches, in
         ' CMB_function_FS_list order. Only the chosen switch's flag is replaced; the other three
         ' are read back and kept.
@@ -385,12 +385,12 @@ Partial Public Class frm_MK4_01
 
         ' Example: stored value 5 (flags at bits 1 and 3), with index 1 set to 1, gives 1 + 2 + 4
         ' = 7.
-        I_String = I_temp(0) * 1 + I_temp(1) * 2 + I_temp(2) * 4 + I_temp(3) * 8
+        I_mask = I_temp(0) * 1 + I_temp(1) * 2 + I_temp(2) * 4 + I_temp(3) * 8
 
         ' The mask never exceeds 15, so the high nibble is always 0 and the whole value goes into
         ' the low column.
         I_A_nu = 0
-        I_B_nu = I_String
+        I_B_nu = I_mask
 
         GI_Bank_date(GI_현재선택_Preset_No, 18) = I_A_nu
         GI_Bank_date(GI_현재선택_Preset_No, 19) = I_B_nu

@@ -1213,8 +1213,8 @@ Module mdlTool
     Public Sub ImageProportionCalc(ByRef picDevice As PictureBox, ByVal iMaxX As Integer, ByVal iMaxY As Integer, Optional ByVal bSwapImageXY As Boolean = False)
         'Picturebox의 SIZE와 TOP 매개변수를 설정해 주면 가로세로비율을 계산해 준다.
         '----------------------------------------------------------------------------
-        Dim nImgX_0001 As Long
-        Dim nImgY_0001 As Long
+        Dim nImgX As Long
+        Dim nImgY As Long
 
         If picDevice.Image Is Nothing Then
             Exit Sub
@@ -1232,15 +1232,15 @@ Module mdlTool
         Dim sngImage As Single
 
         If bSwapImageXY Then
-            nImgX_0001 = picDevice.Image.Height
-            nImgY_0001 = picDevice.Image.Width
+            nImgX = picDevice.Image.Height
+            nImgY = picDevice.Image.Width
         Else
-            nImgX_0001 = picDevice.Image.Width
-            nImgY_0001 = picDevice.Image.Height
+            nImgX = picDevice.Image.Width
+            nImgY = picDevice.Image.Height
         End If
 
         sngDevice = iMaxX / iMaxY
-        sngImage = nImgX_0001 / nImgY_0001
+        sngImage = nImgX / nImgY
 
         If sngImage < sngDevice Then
             picDevice.Height = iMaxY
