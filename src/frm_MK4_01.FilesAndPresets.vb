@@ -54,12 +54,10 @@ Partial Public Class frm_MK4_01
         If dlgSave.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             I_stream = dlgSave.OpenFile()
             If (I_stream IsNot Nothing) Then
-                Dim Pc_filename As String = ""
-                Pc_filename = dlgSave.FileName
                 ' OpenFile creates the file and returns an open stream. The stream is closed here
                 ' so MidiFileWrite can open the same path by name.
                 I_stream.Close()
-                Call MidiFileWrite(Pc_filename, BY_buff)
+                Call MidiFileWrite(dlgSave.FileName, BY_buff)
             End If
         End If
     End Sub
@@ -155,7 +153,6 @@ Partial Public Class frm_MK4_01
         Dim B1 As Integer = 0
         Dim B2 As Integer = 0
         Dim S_Bank_name As String
-        Dim S_hap As String = ""
         '*************************************************
         '    Preset List 채우기
         '*************************************************
@@ -171,8 +168,7 @@ Partial Public Class frm_MK4_01
             ' Only codes 31 to 122 are kept. Any other pair is dropped, not replaced, so the name
             ' just gets shorter. A slot with no codes in range yields an empty name.
             If B1 * 16 + B2 > 30 And B1 * 16 + B2 < 123 Then
-                S_hap = Chr(B1 * 16 + B2)
-                S_Bank_name = S_Bank_name & S_hap
+                S_Bank_name = S_Bank_name & Chr(B1 * 16 + B2)
             End If
         Next
         List_preset.Items.Add(Trim(Str(0)) & ": " & S_Bank_name)
@@ -183,8 +179,7 @@ Partial Public Class frm_MK4_01
                 B1 = GI_Bank_date(idx, 42 + I_idx_cont * 2)
                 B2 = GI_Bank_date(idx, 43 + I_idx_cont * 2)
                 If B1 * 16 + B2 > 30 And B1 * 16 + B2 < 123 Then
-                    S_hap = Chr(B1 * 16 + B2)
-                    S_Bank_name = S_Bank_name & S_hap
+                    S_Bank_name = S_Bank_name & Chr(B1 * 16 + B2)
                 End If
             Next
             List_preset.Items.Add(Trim(Str(idx + 1)) & " : " & S_Bank_name)
@@ -370,16 +365,13 @@ Partial Public Class frm_MK4_01
                 Next
                 Dim i1, b1, b2 As Integer
                 Dim hab As String = ""
-                Dim S_md As String = ""
                 i1 = 0
                 Do
-                    S_md = ""
                     b1 = GI_Bank_date(PI_Copy_Item_NO - 1, 42 + i1 * 2)
                     b2 = GI_Bank_date(PI_Copy_Item_NO - 1, 43 + i1 * 2)
 
                     If b1 * 16 + b2 > 30 And b1 * 16 + b2 < 123 Then
-                        S_md = Chr(b1 * 16 + b2)
-                        hab = hab & S_md
+                        hab = hab & Chr(b1 * 16 + b2)
                     End If
                     i1 = i1 + 1
                 Loop Until i1 > 15
@@ -416,16 +408,13 @@ Partial Public Class frm_MK4_01
                 Next
                 Dim i1, b1, b2 As Integer
                 Dim hab As String = ""
-                Dim S_md As String = ""
                 i1 = 0
                 Do
-                    S_md = ""
                     b1 = GI_Bank_date(PI_Copy_song_item_no + 251, 42 + i1 * 2)
                     b2 = GI_Bank_date(PI_Copy_song_item_no + 251, 43 + i1 * 2)
 
                     If b1 * 16 + b2 > 30 And b1 * 16 + b2 < 123 Then
-                        S_md = Chr(b1 * 16 + b2)
-                        hab = hab & S_md
+                        hab = hab & Chr(b1 * 16 + b2)
                     End If
                     i1 = i1 + 1
                 Loop Until i1 > 15
@@ -539,11 +528,8 @@ Partial Public Class frm_MK4_01
     End Sub
 
     Sub 현재_song표시하기()
-        Dim Ii_선택된songs As Integer
-
         PI_선택된_songS_선택번호 = list_songs.SelectedIndex
-        Ii_선택된songs = PI_선택된_songS_선택번호
-        Call 선택된songs의_내용보여주기(Ii_선택된songs)
+        Call 선택된songs의_내용보여주기(PI_선택된_songS_선택번호)
 
     End Sub
 
@@ -560,7 +546,6 @@ Partial Public Class frm_MK4_01
 
         Dim B1, B2, I_idx_cont As Integer
 
-        Dim S_hap As String
         Dim S_Bank_name As String
         List_Preset_in_song.Items.Clear()
         For I_idx_cont = 0 To 4
@@ -573,17 +558,12 @@ Partial Public Class frm_MK4_01
         PB_제목표시중 = True
         txt_song_title.Text = ""
         S_Bank_name = ""
-        S_hap = ""
-        Dim B1a, B2a As Integer
         ' Preset 제목 읽기
-        B1a = 0
-        B2a = 0
         For I_idx_cont = 0 To 15
-            B1a = GI_Bank_date(GI_현재선택_Preset_No, 42 + I_idx_cont * 2)
-            B2a = GI_Bank_date(GI_현재선택_Preset_No, 43 + I_idx_cont * 2)
-            If B1a * 16 + B2a > 30 And B1a * 16 + B2a < 123 Then
-                S_hap = Chr(B1a * 16 + B2a)
-                S_Bank_name = S_Bank_name & S_hap
+            B1 = GI_Bank_date(GI_현재선택_Preset_No, 42 + I_idx_cont * 2)
+            B2 = GI_Bank_date(GI_현재선택_Preset_No, 43 + I_idx_cont * 2)
+            If B1 * 16 + B2 > 30 And B1 * 16 + B2 < 123 Then
+                S_Bank_name = S_Bank_name & Chr(B1 * 16 + B2)
             End If
         Next
         txt_song_title.Text += RTrim(S_Bank_name)
@@ -600,7 +580,6 @@ Partial Public Class frm_MK4_01
         On Error Resume Next
         Dim B1, B2 As Integer
         Dim 해당악기, 대입악기 As Integer
-        Dim Bx As Integer
         If i_index = 0 Then
             해당악기 = 251
         ElseIf i_index < 0 Then
@@ -615,7 +594,7 @@ Partial Public Class frm_MK4_01
         B1 = GI_Bank_date(해당악기 - 1, 10)
         B2 = GI_Bank_date(해당악기 - 1, 11)
         Dim b_idx As Integer
-        Dim S_hap, S_Bank_name As String
+        Dim S_Bank_name As String
         For b_idx = 1 To 4
             If PI_Bit(B2, b_idx) = 1 Then
                 PB_선택(b_idx).Checked = True
@@ -714,7 +693,6 @@ Partial Public Class frm_MK4_01
         cmb_Xpdl_channel.Text = cmb_Xpdl_channel.Items.Item(B1 * 16 + B2)
         B1 = GI_Bank_date(대입악기, 34)
         B2 = GI_Bank_date(대입악기, 35)
-        Bx = B1 * 16 + B2
         cmb_Xpdl_number.Text = cmb_Xpdl_number.Items.Item(B1 * 16 + B2)
 
         B1 = GI_Bank_date(대입악기, 36)
@@ -728,14 +706,12 @@ Partial Public Class frm_MK4_01
         cmb_Xpdl_Begin_value.Text = cmb_Xpdl_Begin_value.Items.Item(B1 * 16 + B2)
 
         S_Bank_name = ""
-        S_hap = ""
         ' Preset 제목 읽기
         For I_idx_cont = 0 To 15
             B1 = GI_Bank_date(대입악기, 42 + I_idx_cont * 2)
             B2 = GI_Bank_date(대입악기, 43 + I_idx_cont * 2)
             If B1 * 16 + B2 > 30 And B1 * 16 + B2 < 123 Then
-                S_hap = Chr(B1 * 16 + B2)
-                S_Bank_name = S_Bank_name & S_hap
+                S_Bank_name = S_Bank_name & Chr(B1 * 16 + B2)
             End If
         Next
         ' += relies on the box having been cleared first, as 현재_preset_표시하기 does.

@@ -548,10 +548,7 @@ Partial Public Class frm_MK4_01
     End Sub
 
     Private Sub list_available_preset_MouseDoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles list_available_preset.MouseDoubleClick
-        Dim int_listindex As Integer = 0
         Dim I_A_nu, I_B_nu As Integer
-
-        int_listindex = list_available_preset.SelectedIndex ' 선택하려는 아이템의 순서번호를 리턴
 
         ' A song slot must be selected first. Its column pair 10+2n and 11+2n receives the
         ' available-preset index.
@@ -643,10 +640,7 @@ Partial Public Class frm_MK4_01
     End Sub
 
     Private Sub list_available_songs_MouseDoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles list_available_songs.MouseDoubleClick
-        Dim int_listindex As Integer = 0
         Dim I_A_nu, I_B_nu As Integer
-
-        int_listindex = list_available_songs.SelectedIndex ' 선택하려는 아이템의 순서번호를 리턴
 
         If list_song_set_list.SelectedIndex > -1 Then
             GI_현재선택_Preset_No = list_Set_list.SelectedIndex + 350
@@ -698,7 +692,7 @@ Partial Public Class frm_MK4_01
         ' running.
         If PI_현재받은숫자 >= 27010 Then
             Tim진행.Stop()
-            BY_buff = (MidiReadExGetResult())
+            BY_buff = MidiReadExGetResult()
             ' The reply must begin with 240 (0xF0, SysEx start). A leading 0 marks a three-byte
             ' manufacturer ID, here 0, 33, 6, and the three bytes after it must also match.
             If BY_buff(0) = 240 And _
@@ -745,7 +739,7 @@ Partial Public Class frm_MK4_01
     Private Sub Button3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 
 
-        BY_buff = (MidiReadExGetResult())
+        BY_buff = MidiReadExGetResult()
 
         MidiFileWrite("test.syx", BY_buff)
 

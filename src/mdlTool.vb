@@ -121,9 +121,9 @@ Module mdlTool
                 Midd = nRemain \ 28
                 Final = nRemain Mod 28
 
-                arrResult.Add(str_FirstArray(CInt(Init)))
-                arrResult.Add(str_MidArray(CInt(Midd)))
-                arrResult.Add(str_LastArray(CInt(Final)))
+                arrResult.Add(str_FirstArray(Init))
+                arrResult.Add(str_MidArray(Midd))
+                arrResult.Add(str_LastArray(Final))
 
             End If
             If (UniVal >= 12593 And UniVal <= 12622) Then
@@ -332,7 +332,6 @@ Module mdlTool
         Dim HttpRequest As Net.WebRequest
         Dim HttpResponse As Net.WebResponse
         Dim rd As IO.StreamReader
-        Dim sFinalRet As String
 
         '주소 앞에 http:// 나 https:// 가 없으면 http:// 를 붙여준다
         If sWebUrl.IndexOf("http://", StringComparison.InvariantCultureIgnoreCase) < 0 And sWebUrl.IndexOf("https://", StringComparison.InvariantCultureIgnoreCase) < 0 Then
@@ -348,13 +347,12 @@ Module mdlTool
             rd = New IO.StreamReader(HttpResponse.GetResponseStream, encodingArg)
             sRet = rd.ReadToEnd
             rd.Close()
-            sFinalRet = sRet
 
         Catch ex As Net.WebException
             Return ""
         End Try
 
-        Return sFinalRet
+        Return sRet
 
     End Function
 
@@ -864,7 +862,7 @@ Module mdlTool
 
     Private Function _HttpDownloadFile(ByVal sURL As String, ByVal sFileName As String) As Boolean
         Dim n As UInteger = URLDownloadToFileA(Nothing, sURL, sFileName, 1, 0)
-        If n = CType(0UL, UInteger) Then
+        If n = 0 Then
             Return True
         Else
             Return False
@@ -1140,7 +1138,6 @@ Module mdlTool
         Dim i As Integer
         Dim sBuf As String
         Dim sRetBuf As String
-        Dim sNextBuf As String
 
         sBuf = sData.Trim
 
@@ -1148,8 +1145,7 @@ Module mdlTool
             n = sBuf.IndexOf(sSplitChar)
             If 1 <= n Then
                 sRetBuf = sBuf.Substring(0, n).Trim
-                sNextBuf = sBuf.Substring(n + 1).Trim
-                sBuf = sNextBuf
+                sBuf = sBuf.Substring(n + 1).Trim
             Else
                 ' With no separator left, what remains is the last field.
                 sRetBuf = sBuf.Trim
@@ -1315,16 +1311,12 @@ Module mdlTool
         Dim By As Double = gBy
         Dim Cx As Double = gCx
         Dim Cy As Double = gCy
-        Dim Px As Double = gPxRet
-        Dim Py As Double = gPyRet
 
         '선분의 길이를 구한후
         Dim Line As Double = Math.Sqrt((Bx - Ax) ^ 2 + (By - Ay) ^ 2)
 
         '선분의 길이가 0인 경우 점 자신을 리턴 
         If Line = 0 Then
-            Px = Cx
-            Py = Cy
             gPxRet = gCx
             gPyRet = gCy
         Else
