@@ -23,7 +23,7 @@ Module Mdl변수설정
     Public PB_파일읽기 As Boolean = False
 
     '//PS_프리셋
-    Public GI_Bank_date(365, 74) As Integer
+    Public GI_Bank_data(365, 74) As Integer
     Public PI_Bit(16, 5) As Integer
 
     ''' <summary>

@@ -10,7 +10,7 @@ Partial Public Class frm_MK4_01
     ''' <summary>
     ''' Copies the records back into BY_buff in the order the loader used. There are 365 records of
     ''' positions 1–74, and 365 × 74 = 27010 bytes. Position 0 of a record is never copied. This
-    ''' must run before a save, or edits held in GI_Bank_date never reach the file.
+    ''' must run before a save, or edits held in GI_Bank_data never reach the file.
     ''' </summary>
     Sub 현재자료를buff로옮기기()
         Dim I_idx_cont As Integer
@@ -18,13 +18,13 @@ Partial Public Class frm_MK4_01
         PI_Mem_count = 1
         ReDim BY_buff(27009)
         For I_idx_cont = 0 To 27009
-            BY_buff(I_idx_cont) = GI_Bank_date(PI_bank, PI_Mem_count)
+            BY_buff(I_idx_cont) = GI_Bank_data(PI_bank, PI_Mem_count)
             PI_Mem_count = PI_Mem_count + 1
             ' After position 74, the next byte starts the next record. When the loop ends, the
             ' labels show positions 8 and 9 of the last record, which is number 364.
             If PI_Mem_count > 74 Then
-                lab_08.Text = Hex(GI_Bank_date(PI_bank, 8))
-                lab_09.Text = Hex(GI_Bank_date(PI_bank, 9))
+                lab_08.Text = Hex(GI_Bank_data(PI_bank, 8))
+                lab_09.Text = Hex(GI_Bank_data(PI_bank, 9))
                 Bank값.Text = PI_bank
                 PI_bank = PI_bank + 1
                 PI_Mem_count = 1
@@ -82,7 +82,7 @@ Partial Public Class frm_MK4_01
     End Sub
     ''' <summary>
     ''' Reads exactly 27010 bytes into BY_buff. The file is then accepted only if its first seven
-    ''' bytes match the expected header, and only then laid into GI_Bank_date, record by record.
+    ''' bytes match the expected header, and only then laid into GI_Bank_data, record by record.
     ''' </summary>
     Sub openfile자료읽기(ByVal S_filename As String)
         Dim V_byte As Byte
@@ -133,11 +133,11 @@ Partial Public Class frm_MK4_01
         PI_Mem_count = 1
 
         For I_idx_cont = 0 To 27009
-            GI_Bank_date(PI_bank, PI_Mem_count) = BY_buff(I_idx_cont)
+            GI_Bank_data(PI_bank, PI_Mem_count) = BY_buff(I_idx_cont)
             PI_Mem_count = PI_Mem_count + 1
             If PI_Mem_count > 74 Then
-                lab_08.Text = Hex(GI_Bank_date(PI_bank, 8))
-                lab_09.Text = Hex(GI_Bank_date(PI_bank, 9))
+                lab_08.Text = Hex(GI_Bank_data(PI_bank, 8))
+                lab_09.Text = Hex(GI_Bank_data(PI_bank, 9))
                 Bank값.Text = PI_bank
                 PI_bank = PI_bank + 1
                 PI_Mem_count = 1
@@ -163,8 +163,8 @@ Partial Public Class frm_MK4_01
         For I_idx_cont = 0 To 15
             ' Record 250 is the global preset and is listed first as row 0. So List_preset row n
             ' (n ≥ 1) is record n − 1.
-            B1 = GI_Bank_date(250, 42 + I_idx_cont * 2)
-            B2 = GI_Bank_date(250, 43 + I_idx_cont * 2)
+            B1 = GI_Bank_data(250, 42 + I_idx_cont * 2)
+            B2 = GI_Bank_data(250, 43 + I_idx_cont * 2)
             ' Only codes 31 to 122 are kept. Any other pair is dropped, not replaced, so the name
             ' just gets shorter. A slot with no codes in range yields an empty name.
             If B1 * 16 + B2 > 30 And B1 * 16 + B2 < 123 Then
@@ -176,8 +176,8 @@ Partial Public Class frm_MK4_01
         For idx = 0 To 249
             S_Bank_name = ""
             For I_idx_cont = 0 To 15
-                B1 = GI_Bank_date(idx, 42 + I_idx_cont * 2)
-                B2 = GI_Bank_date(idx, 43 + I_idx_cont * 2)
+                B1 = GI_Bank_data(idx, 42 + I_idx_cont * 2)
+                B2 = GI_Bank_data(idx, 43 + I_idx_cont * 2)
                 If B1 * 16 + B2 > 30 And B1 * 16 + B2 < 123 Then
                     S_Bank_name = S_Bank_name & Chr(B1 * 16 + B2)
                 End If
@@ -220,7 +220,7 @@ Partial Public Class frm_MK4_01
         Dim idx As Integer
         S_hap = ""
         For idx = 1 To 74
-            S_hap = S_hap & idx & " : " & Hex(GI_Bank_date(BANK_NO, idx)) & "  "
+            S_hap = S_hap & idx & " : " & Hex(GI_Bank_data(BANK_NO, idx)) & "  "
         Next
         bankA.Text = S_hap
 
@@ -253,8 +253,8 @@ Partial Public Class frm_MK4_01
         B2 = I_select_syo(1) + I_select_syo(2) * 2 + I_select_syo(3) * 4 + I_select_syo(4) * 8
         B1 = I_select_syo(5) + I_select_syo(6) * 2 + I_select_syo(7) * 4
 
-        GI_Bank_date(GI_현재선택_Preset_No, 10) = B1
-        GI_Bank_date(GI_현재선택_Preset_No, 11) = B2
+        GI_Bank_data(GI_현재선택_Preset_No, 10) = B1
+        GI_Bank_data(GI_현재선택_Preset_No, 11) = B2
 
     End Sub
 
@@ -281,8 +281,8 @@ Partial Public Class frm_MK4_01
         B2 = I_select_syo(1) + I_select_syo(2) * 2 + I_select_syo(3) * 4 + I_select_syo(4) * 8
         B1 = I_select_syo(5) + I_select_syo(6) * 2 + I_select_syo(7) * 4
 
-        GI_Bank_date(GI_현재선택_Preset_No, 12) = B1
-        GI_Bank_date(GI_현재선택_Preset_No, 13) = B2
+        GI_Bank_data(GI_현재선택_Preset_No, 12) = B1
+        GI_Bank_data(GI_현재선택_Preset_No, 13) = B2
 
 
     End Sub
@@ -305,8 +305,8 @@ Partial Public Class frm_MK4_01
         B2 = I_select_syo(1) + I_select_syo(2) * 2 + I_select_syo(3) * 4 + I_select_syo(4) * 8
         B1 = I_select_syo(5) + I_select_syo(6) * 2 + I_select_syo(7) * 4
 
-        GI_Bank_date(GI_현재선택_Preset_No, 14) = B1
-        GI_Bank_date(GI_현재선택_Preset_No, 15) = B2
+        GI_Bank_data(GI_현재선택_Preset_No, 14) = B1
+        GI_Bank_data(GI_현재선택_Preset_No, 15) = B2
 
     End Sub
 
@@ -329,8 +329,8 @@ Partial Public Class frm_MK4_01
         B2 = I_select_syo(1) + I_select_syo(2) * 2 + I_select_syo(3) * 4 + I_select_syo(4) * 8
         B1 = I_select_syo(5) + I_select_syo(6) * 2 + I_select_syo(7) * 4
 
-        GI_Bank_date(GI_현재선택_Preset_No, 16) = B1
-        GI_Bank_date(GI_현재선택_Preset_No, 17) = B2
+        GI_Bank_data(GI_현재선택_Preset_No, 16) = B1
+        GI_Bank_data(GI_현재선택_Preset_No, 17) = B2
 
     End Sub
 
@@ -361,14 +361,14 @@ Partial Public Class frm_MK4_01
                 ' Only positions 10–73 are copied: the switch groups, program changes, pedal
                 ' settings and name. Positions 1–9 of the target stay as they were.
                 For I_idx_cont = 10 To 73
-                    GI_Bank_date(PI_Copy_Item_NO - 1, I_idx_cont) = GI_Bank_date(I_source, I_idx_cont)
+                    GI_Bank_data(PI_Copy_Item_NO - 1, I_idx_cont) = GI_Bank_data(I_source, I_idx_cont)
                 Next
                 Dim i1, b1, b2 As Integer
                 Dim hab As String = ""
                 i1 = 0
                 Do
-                    b1 = GI_Bank_date(PI_Copy_Item_NO - 1, 42 + i1 * 2)
-                    b2 = GI_Bank_date(PI_Copy_Item_NO - 1, 43 + i1 * 2)
+                    b1 = GI_Bank_data(PI_Copy_Item_NO - 1, 42 + i1 * 2)
+                    b2 = GI_Bank_data(PI_Copy_Item_NO - 1, 43 + i1 * 2)
 
                     If b1 * 16 + b2 > 30 And b1 * 16 + b2 < 123 Then
                         hab = hab & Chr(b1 * 16 + b2)
@@ -404,14 +404,14 @@ Partial Public Class frm_MK4_01
                 For I_idx_cont = 10 To 73
                     ' Song row r lives in record r + 251, after the 250 presets and the global
                     ' preset at 250.
-                    GI_Bank_date(PI_Copy_song_item_no + 251, I_idx_cont) = GI_Bank_date(PI_선택된_songS_선택번호 + 251, I_idx_cont)
+                    GI_Bank_data(PI_Copy_song_item_no + 251, I_idx_cont) = GI_Bank_data(PI_선택된_songS_선택번호 + 251, I_idx_cont)
                 Next
                 Dim i1, b1, b2 As Integer
                 Dim hab As String = ""
                 i1 = 0
                 Do
-                    b1 = GI_Bank_date(PI_Copy_song_item_no + 251, 42 + i1 * 2)
-                    b2 = GI_Bank_date(PI_Copy_song_item_no + 251, 43 + i1 * 2)
+                    b1 = GI_Bank_data(PI_Copy_song_item_no + 251, 42 + i1 * 2)
+                    b2 = GI_Bank_data(PI_Copy_song_item_no + 251, 43 + i1 * 2)
 
                     If b1 * 16 + b2 > 30 And b1 * 16 + b2 < 123 Then
                         hab = hab & Chr(b1 * 16 + b2)
@@ -471,8 +471,8 @@ Partial Public Class frm_MK4_01
         For I_idx_cont = 0 To 15
             I_code = 0
             If I_idx_cont < Len(S_title) Then I_code = Asc(Mid(S_title, I_idx_cont + 1, 1))
-            GI_Bank_date(I_bank, 42 + I_idx_cont * 2) = I_code \ 16
-            GI_Bank_date(I_bank, 43 + I_idx_cont * 2) = I_code Mod 16
+            GI_Bank_data(I_bank, 42 + I_idx_cont * 2) = I_code \ 16
+            GI_Bank_data(I_bank, 43 + I_idx_cont * 2) = I_code Mod 16
         Next
     End Sub
 
@@ -550,8 +550,8 @@ Partial Public Class frm_MK4_01
         List_Preset_in_song.Items.Clear()
         For I_idx_cont = 0 To 4
             '   Preset NO
-            B1 = GI_Bank_date(GI_현재선택_Preset_No, 10 + I_idx_cont * 2)
-            B2 = GI_Bank_date(GI_현재선택_Preset_No, 11 + I_idx_cont * 2)
+            B1 = GI_Bank_data(GI_현재선택_Preset_No, 10 + I_idx_cont * 2)
+            B2 = GI_Bank_data(GI_현재선택_Preset_No, 11 + I_idx_cont * 2)
             PI_선택된Available_Preset_선택번호 = B1 * 16 + B2
             List_Preset_in_song.Items.Add(list_available_preset.Items.Item(PI_선택된Available_Preset_선택번호))
         Next
@@ -560,8 +560,8 @@ Partial Public Class frm_MK4_01
         S_Bank_name = ""
         ' Preset 제목 읽기
         For I_idx_cont = 0 To 15
-            B1 = GI_Bank_date(GI_현재선택_Preset_No, 42 + I_idx_cont * 2)
-            B2 = GI_Bank_date(GI_현재선택_Preset_No, 43 + I_idx_cont * 2)
+            B1 = GI_Bank_data(GI_현재선택_Preset_No, 42 + I_idx_cont * 2)
+            B2 = GI_Bank_data(GI_현재선택_Preset_No, 43 + I_idx_cont * 2)
             If B1 * 16 + B2 > 30 And B1 * 16 + B2 < 123 Then
                 S_Bank_name = S_Bank_name & Chr(B1 * 16 + B2)
             End If
@@ -591,8 +591,8 @@ Partial Public Class frm_MK4_01
         B2 = 0
         ' Positions 10/11 fill boxes 1–7, the same boxes PreSet_01_Click packs into them.
         ' Positions 12/13, 14/15 and 16/17 follow for boxes 8–14, 15–21 and 22–28.
-        B1 = GI_Bank_date(해당악기 - 1, 10)
-        B2 = GI_Bank_date(해당악기 - 1, 11)
+        B1 = GI_Bank_data(해당악기 - 1, 10)
+        B2 = GI_Bank_data(해당악기 - 1, 11)
         Dim b_idx As Integer
         Dim S_Bank_name As String
         For b_idx = 1 To 4
@@ -610,8 +610,8 @@ Partial Public Class frm_MK4_01
                 PB_선택(b_idx + 4).Checked = False
             End If
         Next
-        B1 = GI_Bank_date(해당악기 - 1, 12)
-        B2 = GI_Bank_date(해당악기 - 1, 13)
+        B1 = GI_Bank_data(해당악기 - 1, 12)
+        B2 = GI_Bank_data(해당악기 - 1, 13)
         For b_idx = 1 To 4
             If PI_Bit(B2, b_idx) = 1 Then
                 PB_선택(b_idx + 7).Checked = True
@@ -627,8 +627,8 @@ Partial Public Class frm_MK4_01
                 PB_선택(b_idx + 7 + 4).Checked = False
             End If
         Next
-        B1 = GI_Bank_date(해당악기 - 1, 14)
-        B2 = GI_Bank_date(해당악기 - 1, 15)
+        B1 = GI_Bank_data(해당악기 - 1, 14)
+        B2 = GI_Bank_data(해당악기 - 1, 15)
         For b_idx = 1 To 4
             If PI_Bit(B2, b_idx) = 1 Then
                 PB_선택(b_idx + 14).Checked = True
@@ -644,8 +644,8 @@ Partial Public Class frm_MK4_01
                 PB_선택(b_idx + 14 + 4).Checked = False
             End If
         Next
-        B1 = GI_Bank_date(해당악기 - 1, 16)
-        B2 = GI_Bank_date(해당악기 - 1, 17)
+        B1 = GI_Bank_data(해당악기 - 1, 16)
+        B2 = GI_Bank_data(해당악기 - 1, 17)
         For b_idx = 1 To 4
             If PI_Bit(B2, b_idx) = 1 Then
                 PB_선택(b_idx + 21).Checked = True
@@ -664,52 +664,52 @@ Partial Public Class frm_MK4_01
         대입악기 = 해당악기 - 1
         ' Positions 18–29 hold six program-change numbers. Each is a nibble pair used as the combo
         ' item index, so 0 and 5 give item 5.
-        B1 = GI_Bank_date(대입악기, 18)
-        B2 = GI_Bank_date(대입악기, 19)
+        B1 = GI_Bank_data(대입악기, 18)
+        B2 = GI_Bank_data(대입악기, 19)
         cmb_pc1_number.Text = cmb_pc1_number.Items.Item(B1 * 16 + B2)
-        B1 = GI_Bank_date(대입악기, 20)
-        B2 = GI_Bank_date(대입악기, 21)
+        B1 = GI_Bank_data(대입악기, 20)
+        B2 = GI_Bank_data(대입악기, 21)
         cmb_pc2_number.Text = cmb_pc2_number.Items.Item(B1 * 16 + B2)
-        B1 = GI_Bank_date(대입악기, 22)
-        B2 = GI_Bank_date(대입악기, 23)
+        B1 = GI_Bank_data(대입악기, 22)
+        B2 = GI_Bank_data(대입악기, 23)
         cmb_pc3_number.Text = cmb_pc3_number.Items.Item(B1 * 16 + B2)
-        B1 = GI_Bank_date(대입악기, 24)
-        B2 = GI_Bank_date(대입악기, 25)
+        B1 = GI_Bank_data(대입악기, 24)
+        B2 = GI_Bank_data(대입악기, 25)
         cmb_pc4_number.Text = cmb_pc4_number.Items.Item(B1 * 16 + B2)
-        B1 = GI_Bank_date(대입악기, 26)
-        B2 = GI_Bank_date(대입악기, 27)
+        B1 = GI_Bank_data(대입악기, 26)
+        B2 = GI_Bank_data(대입악기, 27)
         cmb_pc5_number.Text = cmb_pc5_number.Items.Item(B1 * 16 + B2)
-        B1 = GI_Bank_date(대입악기, 28)
-        B2 = GI_Bank_date(대입악기, 29)
+        B1 = GI_Bank_data(대입악기, 28)
+        B2 = GI_Bank_data(대입악기, 29)
         cmb_pc6_number.Text = cmb_pc6_number.Items.Item(B1 * 16 + B2)
 
 
         ' Positions 30–41 feed the six Xpdl combos with the same pair encoding.
-        B1 = GI_Bank_date(대입악기, 30)
-        B2 = GI_Bank_date(대입악기, 31)
+        B1 = GI_Bank_data(대입악기, 30)
+        B2 = GI_Bank_data(대입악기, 31)
         cmb_Xpdl_select.Text = cmb_Xpdl_select.Items.Item(B1 * 16 + B2)
-        B1 = GI_Bank_date(대입악기, 32)
-        B2 = GI_Bank_date(대입악기, 33)
+        B1 = GI_Bank_data(대입악기, 32)
+        B2 = GI_Bank_data(대입악기, 33)
         cmb_Xpdl_channel.Text = cmb_Xpdl_channel.Items.Item(B1 * 16 + B2)
-        B1 = GI_Bank_date(대입악기, 34)
-        B2 = GI_Bank_date(대입악기, 35)
+        B1 = GI_Bank_data(대입악기, 34)
+        B2 = GI_Bank_data(대입악기, 35)
         cmb_Xpdl_number.Text = cmb_Xpdl_number.Items.Item(B1 * 16 + B2)
 
-        B1 = GI_Bank_date(대입악기, 36)
-        B2 = GI_Bank_date(대입악기, 37)
+        B1 = GI_Bank_data(대입악기, 36)
+        B2 = GI_Bank_data(대입악기, 37)
         cmb_Xpdl_Max_value.Text = cmb_Xpdl_Max_value.Items.Item(B1 * 16 + B2)
-        B1 = GI_Bank_date(대입악기, 38)
-        B2 = GI_Bank_date(대입악기, 39)
+        B1 = GI_Bank_data(대입악기, 38)
+        B2 = GI_Bank_data(대입악기, 39)
         cmb_Xpdl_Min_value.Text = cmb_Xpdl_Min_value.Items.Item(B1 * 16 + B2)
-        B1 = GI_Bank_date(대입악기, 40)
-        B2 = GI_Bank_date(대입악기, 41)
+        B1 = GI_Bank_data(대입악기, 40)
+        B2 = GI_Bank_data(대입악기, 41)
         cmb_Xpdl_Begin_value.Text = cmb_Xpdl_Begin_value.Items.Item(B1 * 16 + B2)
 
         S_Bank_name = ""
         ' Preset 제목 읽기
         For I_idx_cont = 0 To 15
-            B1 = GI_Bank_date(대입악기, 42 + I_idx_cont * 2)
-            B2 = GI_Bank_date(대입악기, 43 + I_idx_cont * 2)
+            B1 = GI_Bank_data(대입악기, 42 + I_idx_cont * 2)
+            B2 = GI_Bank_data(대입악기, 43 + I_idx_cont * 2)
             If B1 * 16 + B2 > 30 And B1 * 16 + B2 < 123 Then
                 S_Bank_name = S_Bank_name & Chr(B1 * 16 + B2)
             End If

@@ -17,8 +17,8 @@ Partial Public Class frm_MK4_01
 
 
         'LCH_아래3줄은 Latched Momentary Mix
-        I_F_typeA = GI_Bank_date(364, 18)
-        I_F_typeB = GI_Bank_date(364, 19)
+        I_F_typeA = GI_Bank_data(364, 18)
+        I_F_typeB = GI_Bank_data(364, 19)
 
         CMB_function_FS_list.Text = "F1"
 
@@ -36,11 +36,11 @@ Partial Public Class frm_MK4_01
     ''' The value of the nibble pair at positions I_pos and I_pos + 1 of record I_bank.
     ''' </summary>
     Function 값읽기(ByVal I_bank As Integer, ByVal I_pos As Integer) As Integer
-        Return GI_Bank_date(I_bank, I_pos) * 16 + GI_Bank_date(I_bank, I_pos + 1)
+        Return GI_Bank_data(I_bank, I_pos) * 16 + GI_Bank_data(I_bank, I_pos + 1)
     End Function
 
     ''' <summary>
-    ''' Fills every tab from GI_Bank_date once a dump is laid out. Each combo shows the value its
+    ''' Fills every tab from GI_Bank_data once a dump is laid out. Each combo shows the value its
     ''' handler writes back, so showing a dump leaves it as it was.
     ''' </summary>
     Public Sub 기본화면setting()
@@ -119,8 +119,8 @@ Partial Public Class frm_MK4_01
             ' A name is 16 characters, each stored as a nibble pair starting at column 42, so the
             ' name spans columns 42 to 73.
             For D_loop_2 = 0 To 15
-                D_temp_1 = GI_Bank_date(D_loop_1, 42 + D_loop_2 * 2)
-                D_temp_2 = GI_Bank_date(D_loop_1, 43 + D_loop_2 * 2)
+                D_temp_1 = GI_Bank_data(D_loop_1, 42 + D_loop_2 * 2)
+                D_temp_2 = GI_Bank_data(D_loop_1, 43 + D_loop_2 * 2)
                 ' Codes 31 to 122 are kept. Any other code is dropped, not replaced, so the shown
                 ' name can be shorter than 16 characters.
                 If D_temp_1 * 16 + D_temp_2 > 30 And D_temp_1 * 16 + D_temp_2 < 123 Then
@@ -155,8 +155,8 @@ Partial Public Class frm_MK4_01
 
         For D_loop_2 = 0 To 4
 
-            D_temp_1 = GI_Bank_date(D_loop_1, 10 + D_loop_2 * 2)
-            D_temp_2 = GI_Bank_date(D_loop_1, 11 + D_loop_2 * 2)
+            D_temp_1 = GI_Bank_data(D_loop_1, 10 + D_loop_2 * 2)
+            D_temp_2 = GI_Bank_data(D_loop_1, 11 + D_loop_2 * 2)
             PI_선택된Available_Preset_선택번호 = D_temp_1 * 16 + D_temp_2
             List_Preset_in_song.Items.Add(list_available_preset.Items(PI_선택된Available_Preset_선택번호))
 
@@ -173,14 +173,14 @@ Partial Public Class frm_MK4_01
         GI_현재선택_Preset_No = 359
         ' Row 359 column pair 10/11 holds 0 for OUT and 1 for any other choice.
         If Cmb_midi_out.Text = "OUT" Then
-            GI_Bank_date(GI_현재선택_Preset_No, 10) = 0
-            GI_Bank_date(GI_현재선택_Preset_No, 11) = 0
+            GI_Bank_data(GI_현재선택_Preset_No, 10) = 0
+            GI_Bank_data(GI_현재선택_Preset_No, 11) = 0
 
         Else
             Cmb_midi_out.Text = "Thru"
 
-            GI_Bank_date(GI_현재선택_Preset_No, 10) = 0
-            GI_Bank_date(GI_현재선택_Preset_No, 11) = 1
+            GI_Bank_data(GI_현재선택_Preset_No, 10) = 0
+            GI_Bank_data(GI_현재선택_Preset_No, 11) = 1
 
         End If
 
@@ -194,11 +194,11 @@ Partial Public Class frm_MK4_01
         ' Index 16 is written as nibbles 1 and 0, which is the value 16. Indexes 0 to 15 fit in
         ' the low nibble alone.
         If I_temp_int = 16 Then
-            GI_Bank_date(GI_현재선택_Preset_No, 12) = 1
-            GI_Bank_date(GI_현재선택_Preset_No, 13) = 0
+            GI_Bank_data(GI_현재선택_Preset_No, 12) = 1
+            GI_Bank_data(GI_현재선택_Preset_No, 13) = 0
         Else
-            GI_Bank_date(GI_현재선택_Preset_No, 12) = 0
-            GI_Bank_date(GI_현재선택_Preset_No, 13) = I_temp_int
+            GI_Bank_data(GI_현재선택_Preset_No, 12) = 0
+            GI_Bank_data(GI_현재선택_Preset_No, 13) = I_temp_int
         End If
 
     End Sub
@@ -208,8 +208,8 @@ Partial Public Class frm_MK4_01
         GI_현재선택_Preset_No = 359
         I_PC_Num = cmb_PC_Number.SelectedIndex
         I_pc_no = cmb_PC_List.SelectedIndex
-        GI_Bank_date(GI_현재선택_Preset_No, 14 + I_pc_no * 2) = 0
-        GI_Bank_date(GI_현재선택_Preset_No, 15 + I_pc_no * 2) = I_PC_Num
+        GI_Bank_data(GI_현재선택_Preset_No, 14 + I_pc_no * 2) = 0
+        GI_Bank_data(GI_현재선택_Preset_No, 15 + I_pc_no * 2) = I_PC_Num
     End Sub
 
     Private Sub CMB_CC_channel_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_CC_channel.SelectedIndexChanged
@@ -221,8 +221,8 @@ Partial Public Class frm_MK4_01
         ' Rows 360 to 363 each hold one parameter (channel, number, on value, off value), and CC
         ' list slot n uses columns 10+2n and 11+2n. Slot 28 would reach columns 66 and 67, which
         ' hold the XPDL global values.
-        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = 0
-        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_C_Num
+        GI_Bank_data(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = 0
+        GI_Bank_data(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_C_Num
     End Sub
 
     Private Sub CMB_CC_Number_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_CC_Number.SelectedIndexChanged
@@ -235,8 +235,8 @@ Partial Public Class frm_MK4_01
         ' one in the odd column. For example, 100 is stored as 6 and 4, since 6*16+4 = 100.
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_B_nu
     End Sub
 
     Private Sub CMB_control_on_v_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_control_on_v.SelectedIndexChanged
@@ -247,8 +247,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_control_on_v.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_B_nu
     End Sub
 
     Private Sub CMB_control_off_v_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_control_off_v.SelectedIndexChanged
@@ -259,8 +259,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_control_off_v.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 10 + I_CC_no * 2) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 11 + I_CC_no * 2) = I_B_nu
     End Sub
 
     Private Sub CMB_XPDL_global_channel_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_XPDL_global_channel.SelectedIndexChanged
@@ -270,8 +270,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_XPDL_global_channel.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 66) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 67) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 66) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 67) = I_B_nu
 
     End Sub
 
@@ -282,8 +282,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_XPDL_global_number.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 66) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 67) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 66) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 67) = I_B_nu
     End Sub
 
     Private Sub CMB_XPDL_global_max_v_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_XPDL_global_max_v.SelectedIndexChanged
@@ -293,8 +293,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_XPDL_global_max_v.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 66) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 67) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 66) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 67) = I_B_nu
     End Sub
 
     Private Sub CMB_XPDL_global_min_v_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_XPDL_global_min_v.SelectedIndexChanged
@@ -304,8 +304,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_XPDL_global_min_v.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 66) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 67) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 66) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 67) = I_B_nu
     End Sub
 
     ''' <summary>
@@ -319,8 +319,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_Util_operate_Mode.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 10) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 11) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 10) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 11) = I_B_nu
     End Sub
 
     Private Sub CMB_Util_popping_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_Util_popping.SelectedIndexChanged
@@ -330,8 +330,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_Util_popping.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 12) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 13) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 12) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 13) = I_B_nu
     End Sub
 
     Private Sub CMB_Util_mute_position_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_Util_mute_position.SelectedIndexChanged
@@ -341,8 +341,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_Util_mute_position.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 14) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 15) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 14) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 15) = I_B_nu
     End Sub
 
     Private Sub CMB_Util_IA_max_page_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_Util_IA_max_page.SelectedIndexChanged
@@ -352,8 +352,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = CMB_Util_IA_max_page.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 16) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 17) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 16) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 17) = I_B_nu
     End Sub
 
     Private Sub CMB_function_wsitch_type_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMB_function_wsitch_type.SelectedIndexChanged
@@ -365,8 +365,8 @@ Partial Public Class frm_MK4_01
         Dim I_A_nu, I_B_nu As Integer
         Dim I_f_num As Integer = CMB_function_wsitch_type.SelectedIndex
 
-        I_A_nu = GI_Bank_date(GI_현재선택_Preset_No, 18)
-        I_B_nu = GI_Bank_date(GI_현재선택_Preset_No, 19)
+        I_A_nu = GI_Bank_data(GI_현재선택_Preset_No, 18)
+        I_B_nu = GI_Bank_data(GI_현재선택_Preset_No, 19)
 
         Dim I_mask As Integer
         ' Bits 1 to 4 of the packed value are the type flags of the four switches, in
@@ -392,8 +392,8 @@ Partial Public Class frm_MK4_01
         I_A_nu = 0
         I_B_nu = I_mask
 
-        GI_Bank_date(GI_현재선택_Preset_No, 18) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 19) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 18) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 19) = I_B_nu
 
     End Sub
 
@@ -409,8 +409,8 @@ Partial Public Class frm_MK4_01
         I_B_nu = I_Cnt_No Mod 16
         ' PC1 to PC6 use column pairs 18/19 through 28/29. The XPDL fields follow at 30/31 through
         ' 40/41.
-        GI_Bank_date(GI_현재선택_Preset_No, 18) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 19) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 18) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 19) = I_B_nu
 
 
     End Sub
@@ -423,8 +423,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_pc2_number.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 20) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 21) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 20) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 21) = I_B_nu
     End Sub
 
     Private Sub cmb_pc3_number_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_pc3_number.SelectedIndexChanged
@@ -435,8 +435,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_pc3_number.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 22) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 23) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 22) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 23) = I_B_nu
     End Sub
 
     Private Sub cmb_pc4_number_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_pc4_number.SelectedIndexChanged
@@ -447,8 +447,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_pc4_number.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 24) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 25) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 24) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 25) = I_B_nu
     End Sub
 
     Private Sub cmb_pc5_number_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_pc5_number.SelectedIndexChanged
@@ -459,8 +459,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_pc5_number.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 26) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 27) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 26) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 27) = I_B_nu
     End Sub
 
     Private Sub cmb_pc6_number_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_pc6_number.SelectedIndexChanged
@@ -471,8 +471,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_pc6_number.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 28) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 29) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 28) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 29) = I_B_nu
     End Sub
 
     Private Sub cmb_Xpdl_select_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_Xpdl_select.SelectedIndexChanged
@@ -483,8 +483,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_Xpdl_select.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 30) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 31) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 30) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 31) = I_B_nu
     End Sub
 
     Private Sub cmb_Xpdl_channel_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_Xpdl_channel.SelectedIndexChanged
@@ -495,8 +495,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_Xpdl_channel.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 32) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 33) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 32) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 33) = I_B_nu
     End Sub
 
     Private Sub cmb_Xpdl_number_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_Xpdl_number.SelectedIndexChanged
@@ -507,8 +507,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_Xpdl_number.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 34) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 35) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 34) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 35) = I_B_nu
     End Sub
 
     Private Sub cmb_Xpdl_Max_value_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_Xpdl_Max_value.SelectedIndexChanged
@@ -519,8 +519,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_Xpdl_Max_value.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 36) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 37) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 36) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 37) = I_B_nu
     End Sub
 
     Private Sub cmb_Xpdl_Min_value_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_Xpdl_Min_value.SelectedIndexChanged
@@ -531,8 +531,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_Xpdl_Min_value.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 38) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 39) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 38) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 39) = I_B_nu
     End Sub
 
     Private Sub cmb_Xpdl_Begin_value_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb_Xpdl_Begin_value.SelectedIndexChanged
@@ -543,8 +543,8 @@ Partial Public Class frm_MK4_01
         I_Cnt_No = cmb_Xpdl_Begin_value.SelectedIndex
         I_A_nu = I_Cnt_No \ 16
         I_B_nu = I_Cnt_No Mod 16
-        GI_Bank_date(GI_현재선택_Preset_No, 40) = I_A_nu
-        GI_Bank_date(GI_현재선택_Preset_No, 41) = I_B_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 40) = I_A_nu
+        GI_Bank_data(GI_현재선택_Preset_No, 41) = I_B_nu
     End Sub
 
     Private Sub list_available_preset_MouseDoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles list_available_preset.MouseDoubleClick
@@ -559,8 +559,8 @@ Partial Public Class frm_MK4_01
             I_A_nu = PI_선택된Available_Preset_선택번호 \ 16
             I_B_nu = PI_선택된Available_Preset_선택번호 Mod 16
 
-            GI_Bank_date(GI_현재선택_Preset_No, 10 + PI_선택된_Preset_in_the_Song_선택번호 * 2) = I_A_nu
-            GI_Bank_date(GI_현재선택_Preset_No, 11 + PI_선택된_Preset_in_the_Song_선택번호 * 2) = I_B_nu
+            GI_Bank_data(GI_현재선택_Preset_No, 10 + PI_선택된_Preset_in_the_Song_선택번호 * 2) = I_A_nu
+            GI_Bank_data(GI_현재선택_Preset_No, 11 + PI_선택된_Preset_in_the_Song_선택번호 * 2) = I_B_nu
 
             List_Preset_in_song.Items.Item(PI_선택된_Preset_in_the_Song_선택번호) = list_available_preset.Items(PI_선택된Available_Preset_선택번호)
         Else
@@ -582,8 +582,8 @@ Partial Public Class frm_MK4_01
         '   2. preset in the song에서 이미 선택되어 있는 Preset No 찾기
         '       After (song + sone Preset No)
         '---------------------------------------------------------------
-        D_temp_1 = GI_Bank_date(GI_현재선택_Preset_No, 10 + PI_선택된_Preset_in_the_Song_선택번호 * 2)
-        D_temp_2 = GI_Bank_date(GI_현재선택_Preset_No, 11 + PI_선택된_Preset_in_the_Song_선택번호 * 2)
+        D_temp_1 = GI_Bank_data(GI_현재선택_Preset_No, 10 + PI_선택된_Preset_in_the_Song_선택번호 * 2)
+        D_temp_2 = GI_Bank_data(GI_현재선택_Preset_No, 11 + PI_선택된_Preset_in_the_Song_선택번호 * 2)
 
         PI_선택된Available_Preset_선택번호 = D_temp_1 * 16 + D_temp_2
     End Sub
@@ -618,8 +618,8 @@ Partial Public Class frm_MK4_01
         ' not a row, so 0 means row 251. list_songs must be filled first, and a value past its
         ' last item throws.
         For D_loop_1 = 0 To 31 ' 총 32개 
-            D_temp_1 = GI_Bank_date(GI_현재선택_Preset_No, 10 + D_loop_1 * 2)
-            D_temp_2 = GI_Bank_date(GI_현재선택_Preset_No, 11 + D_loop_1 * 2)
+            D_temp_1 = GI_Bank_data(GI_현재선택_Preset_No, 10 + D_loop_1 * 2)
+            D_temp_2 = GI_Bank_data(GI_현재선택_Preset_No, 11 + D_loop_1 * 2)
             PI_선택된_available_song번호 = D_temp_1 * 16 + D_temp_2
             list_song_set_list.Items.Add(list_songs.Items(PI_선택된_available_song번호))
         Next
@@ -632,8 +632,8 @@ Partial Public Class frm_MK4_01
         GI_현재선택_Preset_No = list_Set_list.SelectedIndex + 350
         PI_선택된_songInthe_setList번호 = list_song_set_list.SelectedIndex
 
-        D_temp_1 = GI_Bank_date(GI_현재선택_Preset_No, 10 + PI_선택된_songInthe_setList번호 * 2)
-        D_temp_2 = GI_Bank_date(GI_현재선택_Preset_No, 11 + PI_선택된_songInthe_setList번호 * 2)
+        D_temp_1 = GI_Bank_data(GI_현재선택_Preset_No, 10 + PI_선택된_songInthe_setList번호 * 2)
+        D_temp_2 = GI_Bank_data(GI_현재선택_Preset_No, 11 + PI_선택된_songInthe_setList번호 * 2)
 
         PI_선택된_available_song번호 = D_temp_1 * 16 + D_temp_2
 
@@ -650,8 +650,8 @@ Partial Public Class frm_MK4_01
             ' both lists are filled in the same order.
             I_A_nu = PI_선택된_available_song번호 \ 16
             I_B_nu = PI_선택된_available_song번호 Mod 16
-            GI_Bank_date(GI_현재선택_Preset_No, 10 + PI_선택된_songInthe_setList번호 * 2) = I_A_nu
-            GI_Bank_date(GI_현재선택_Preset_No, 11 + PI_선택된_songInthe_setList번호 * 2) = I_B_nu
+            GI_Bank_data(GI_현재선택_Preset_No, 10 + PI_선택된_songInthe_setList번호 * 2) = I_A_nu
+            GI_Bank_data(GI_현재선택_Preset_No, 11 + PI_선택된_songInthe_setList번호 * 2) = I_B_nu
             list_song_set_list.Items.Item(PI_선택된_songInthe_setList번호) = list_songs.Items(PI_선택된_available_song번호)
         Else
             MsgBox("After Selected Preset in the Song ! ", MsgBoxStyle.Critical)

@@ -48,7 +48,7 @@ Public Class EditingTests
         form.list_available_preset.SelectedIndex = 4
         DoubleClick(form.list_available_preset)
         Assert.Equal("5: Five", form.List_Preset_in_song.Items(2))
-        Assert.Equal(4, GI_Bank_date(252, 14) * 16 + GI_Bank_date(252, 15))
+        Assert.Equal(4, GI_Bank_data(252, 14) * 16 + GI_Bank_data(252, 15))
 
         form.List_Preset_in_song.ClearSelected()
         Using boxes As New ModalAnswers("OK")
@@ -113,7 +113,7 @@ Public Class EditingTests
             CopyTo(form.List_preset, form.BankCopy, 5)
         End Using
         For position As Integer = 10 To 73
-            Assert.Equal(GI_Bank_date(2, position), GI_Bank_date(4, position))
+            Assert.Equal(GI_Bank_data(2, position), GI_Bank_data(4, position))
         Next
         Assert.Equal("5 : Lead", form.List_preset.Items(5))
         Assert.Equal("5: Lead", form.list_available_preset.Items(4))
@@ -139,7 +139,7 @@ Public Class EditingTests
             CopyTo(form.list_songs, form.SongCopy, 3)
         End Using
         For position As Integer = 10 To 73
-            Assert.Equal(GI_Bank_date(252, position), GI_Bank_date(255, position))
+            Assert.Equal(GI_Bank_data(252, position), GI_Bank_data(255, position))
         Next
         Assert.Equal("5: Bridge", form.list_songs.Items(4))
         Assert.Equal("5: Bridge", form.list_available_songs.Items(4))

@@ -19,7 +19,7 @@ Module Editor
         UnitMemory = TempFile()
         Environment.SetEnvironmentVariable("MK4_STANDIN_MEMORY", UnitMemory)
         ' The memory a new process starts with; an earlier test may have left a file's bytes there.
-        Array.Clear(GI_Bank_date, 0, GI_Bank_date.Length)
+        Array.Clear(GI_Bank_data, 0, GI_Bank_data.Length)
         Dim form As New frm_MK4_01
         form.Show()
         PumpUntil(Function() form.cmb_inputdevice.Items.Count > 0)
