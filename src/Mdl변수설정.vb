@@ -4,9 +4,6 @@ Module Mdl변수설정
     Public PS_미디1() As ComboBox
     Public PS_미디2() As ComboBox
 
-    ''' <summary>
-    ''' Upper bounds are inclusive in VB, so this holds up to 101 port names, indices 0 through 100.
-    ''' </summary>
     Public GB_MIDI_Input(100) As String
     Public GB_MIDI_Output(100) As String
 
@@ -16,9 +13,6 @@ Module Mdl변수설정
 
     Public GI_현재선택_Preset_No As Integer = 0
 
-    ''' <summary>
-    ''' This buffer holds 27010 bytes, indices 0 through 27009.
-    ''' </summary>
     Public BY_buff(27009) As Byte
     Public PB_파일읽기 As Boolean = False
 
@@ -26,9 +20,6 @@ Module Mdl변수설정
     Public GI_Bank_data(365, 74) As Integer
     Public PI_Bit(16, 5) As Integer
 
-    ''' <summary>
-    ''' 66 entries each, indices 0 through 65.
-    ''' </summary>
     Public PI_루프_H(65) As Integer
     Public PI_루프_L(65) As Integer
     Public PI_PC1채널_H(65) As Integer

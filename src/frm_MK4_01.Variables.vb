@@ -15,10 +15,6 @@ Partial Public Class frm_MK4_01
 #Region "변수-------------------------------------------------------------------"
 
     Private PB_기본폼이정렬이되었는가 As Boolean = False
-    ''' <summary>
-    ''' VB array bounds are inclusive, so (28) gives 29 slots, indices 0 to 28, matching
-    ''' PS_Effect_설명.
-    ''' </summary>
     Private PS_Effect_name(28) As String
     Private PS_Effect_설명(28) As String
 
@@ -56,14 +52,10 @@ Partial Public Class frm_MK4_01
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            ' Components are released only on an explicit Dispose; when called from the
-            ' finalizer, disposing is False and they are left alone.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' The Finally block makes sure the base form still releases its resources even if
-            ' disposing the components throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

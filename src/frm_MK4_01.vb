@@ -9,24 +9,12 @@ Partial Public Class frm_MK4_01
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Hangul identifiers are legal in VB, but the source file must be saved in an encoding that
-    ''' keeps them, or every reference to these fields stops compiling.
-    ''' </summary>
     Friend WithEvents lab설정 As System.Windows.Forms.Label
     Friend WithEvents lab_ver As System.Windows.Forms.Label
-    ''' <summary>
-    ''' WithEvents lets methods attach with a Handles clause; assigning a new control to one of
-    ''' these fields moves those handlers to it, and setting the field to Nothing detaches them.
-    ''' </summary>
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Btn_Open As System.Windows.Forms.Button
     Friend WithEvents btn_save_as As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Each dialog is one instance for the form's life, so if it is shown again, the last FileName
-    ''' and filter settings are still set.
-    ''' </summary>
     Friend WithEvents OpenFileD As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileD As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Btn_send As System.Windows.Forms.Button
@@ -39,10 +27,6 @@ Partial Public Class frm_MK4_01
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
     Friend WithEvents Label27 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A ComboBox's SelectedIndex is -1 and SelectedItem is Nothing until something is picked, so
-    ''' read these only after checking for a selection.
-    ''' </summary>
     Friend WithEvents Cmb_midi_out As System.Windows.Forms.ComboBox
     Friend WithEvents lab_midi_out As System.Windows.Forms.Label
     Friend WithEvents CMB_receive_channel As System.Windows.Forms.ComboBox
@@ -113,15 +97,7 @@ Partial Public Class frm_MK4_01
     Friend WithEvents btn송리스트초기화 As System.Windows.Forms.Button
     Friend WithEvents lab_select_preset_name As System.Windows.Forms.Label
     Friend WithEvents P_진행 As System.Windows.Forms.Panel
-    ''' <summary>
-    ''' Value must stay within Minimum..Maximum, or assigning it throws ArgumentOutOfRangeException.
-    ''' Clamp any computed progress before setting it.
-    ''' </summary>
     Friend WithEvents pro진행율 As System.Windows.Forms.ProgressBar
-    ''' <summary>
-    ''' A Windows Forms Timer raises Tick on the UI thread through the message loop, so it does not
-    ''' fire while that thread is busy, and a slow Tick handler freezes the form.
-    ''' </summary>
     Friend WithEvents Tim진행 As System.Windows.Forms.Timer
     Friend WithEvents lab진행율 As System.Windows.Forms.Label
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
@@ -139,17 +115,10 @@ Partial Public Class frm_MK4_01
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents page As System.Windows.Forms.TextBox
     Friend WithEvents PreSet_00 As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' One menu can serve several controls; its SourceControl property tells which control opened
-    ''' it.
-    ''' </summary>
     Friend WithEvents BankCopy As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents PresetCopyToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SongCopy As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' A single ToolTip component holds the text for many controls, each set through SetToolTip.
-    ''' </summary>
     Friend WithEvents Effect_tooltip As System.Windows.Forms.ToolTip
 
 End Class
