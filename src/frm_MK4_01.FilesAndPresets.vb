@@ -236,13 +236,13 @@ Partial Public Class frm_MK4_01
     ''' </summary>
     Private Sub PreSet_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreSet_01.Click, PreSet_02.Click, _
                     PreSet_03.Click, PreSet_04.Click, PreSet_05.Click, PreSet_06.Click, PreSet_07.Click
-        Dim I_select_syo(7) As Integer
+        Dim I_checked(7) As Integer
         Dim B1, B2 As Integer
         For Idx = 1 To 7
             If PB_선택(Idx).Checked() = True Then
-                I_select_syo(Idx) = 1
+                I_checked(Idx) = 1
             Else
-                I_select_syo(Idx) = 0
+                I_checked(Idx) = 0
             End If
 
         Next
@@ -250,8 +250,8 @@ Partial Public Class frm_MK4_01
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
         If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 250
 
-        B2 = I_select_syo(1) + I_select_syo(2) * 2 + I_select_syo(3) * 4 + I_select_syo(4) * 8
-        B1 = I_select_syo(5) + I_select_syo(6) * 2 + I_select_syo(7) * 4
+        B2 = I_checked(1) + I_checked(2) * 2 + I_checked(3) * 4 + I_checked(4) * 8
+        B1 = I_checked(5) + I_checked(6) * 2 + I_checked(7) * 4
 
         GI_Bank_data(GI_현재선택_Preset_No, 10) = B1
         GI_Bank_data(GI_현재선택_Preset_No, 11) = B2
@@ -265,21 +265,21 @@ Partial Public Class frm_MK4_01
     Private Sub PreSet_08_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreSet_08.Click, PreSet_09.Click, _
                 PreSet_10.Click, PreSet_11.Click, PreSet_12.Click, PreSet_13.Click, PreSet_14.Click
 
-        Dim I_select_syo(7) As Integer
+        Dim I_checked(7) As Integer
         Dim B1, B2 As Integer
         For Idx = 1 To 7
             If PB_선택(7 + Idx).Checked() = True Then
-                I_select_syo(Idx) = 1
+                I_checked(Idx) = 1
             Else
-                I_select_syo(Idx) = 0
+                I_checked(Idx) = 0
             End If
         Next
 
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
         If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 250
 
-        B2 = I_select_syo(1) + I_select_syo(2) * 2 + I_select_syo(3) * 4 + I_select_syo(4) * 8
-        B1 = I_select_syo(5) + I_select_syo(6) * 2 + I_select_syo(7) * 4
+        B2 = I_checked(1) + I_checked(2) * 2 + I_checked(3) * 4 + I_checked(4) * 8
+        B1 = I_checked(5) + I_checked(6) * 2 + I_checked(7) * 4
 
         GI_Bank_data(GI_현재선택_Preset_No, 12) = B1
         GI_Bank_data(GI_현재선택_Preset_No, 13) = B2
@@ -289,21 +289,21 @@ Partial Public Class frm_MK4_01
 
     Private Sub PreSet_15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreSet_15.Click, PreSet_16.Click, _
                 PreSet_17.Click, PreSet_18.Click, PreSet_19.Click, PreSet_20.Click, PreSet_21.Click
-        Dim I_select_syo(7) As Integer
+        Dim I_checked(7) As Integer
         Dim B1, B2 As Integer
         For Idx = 1 To 7
             If PB_선택(14 + Idx).Checked() = True Then
-                I_select_syo(Idx) = 1
+                I_checked(Idx) = 1
             Else
-                I_select_syo(Idx) = 0
+                I_checked(Idx) = 0
             End If
         Next
 
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
         If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 250
 
-        B2 = I_select_syo(1) + I_select_syo(2) * 2 + I_select_syo(3) * 4 + I_select_syo(4) * 8
-        B1 = I_select_syo(5) + I_select_syo(6) * 2 + I_select_syo(7) * 4
+        B2 = I_checked(1) + I_checked(2) * 2 + I_checked(3) * 4 + I_checked(4) * 8
+        B1 = I_checked(5) + I_checked(6) * 2 + I_checked(7) * 4
 
         GI_Bank_data(GI_현재선택_Preset_No, 14) = B1
         GI_Bank_data(GI_현재선택_Preset_No, 15) = B2
@@ -313,21 +313,21 @@ Partial Public Class frm_MK4_01
     Private Sub PreSet_22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreSet_22.Click, PreSet_23.Click, _
                     PreSet_24.Click, PreSet_25.Click, PreSet_26.Click, PreSet_27.Click, PreSet_28.Click
 
-        Dim I_select_syo(7) As Integer
+        Dim I_checked(7) As Integer
         Dim B1, B2 As Integer
         For Idx = 1 To 7
             If PB_선택(21 + Idx).Checked() = True Then
-                I_select_syo(Idx) = 1
+                I_checked(Idx) = 1
             Else
-                I_select_syo(Idx) = 0
+                I_checked(Idx) = 0
             End If
         Next
 
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
         If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 250
 
-        B2 = I_select_syo(1) + I_select_syo(2) * 2 + I_select_syo(3) * 4 + I_select_syo(4) * 8
-        B1 = I_select_syo(5) + I_select_syo(6) * 2 + I_select_syo(7) * 4
+        B2 = I_checked(1) + I_checked(2) * 2 + I_checked(3) * 4 + I_checked(4) * 8
+        B1 = I_checked(5) + I_checked(6) * 2 + I_checked(7) * 4
 
         GI_Bank_data(GI_현재선택_Preset_No, 16) = B1
         GI_Bank_data(GI_현재선택_Preset_No, 17) = B2
